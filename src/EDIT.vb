@@ -1,0 +1,76 @@
+Imports System.IO
+Public Class EDIT
+    ''' <summary>
+    ''' Clears the grid, then adds one row per line of Model.CFG. If the file is missing, the grid
+    ''' stays empty.
+    ''' </summary>
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button_Load.Click
+
+        Dim param As String = ""
+        Dim i As Integer = 0
+        DataGridView_ReceivedData.Rows.Clear()
+        Dim str5 As String = ".\" + "Model.CFG"
+        If File.Exists(str5) Then
+            Dim objReader As StreamReader = New StreamReader(str5)
+            Dim temp As String
+            While objReader.Peek <> -1
+                temp = objReader.ReadLine()
+                ' Every "/" is stripped before splitting on "|", so no field can keep a slash.
+                temp = temp.Replace("/", "")
+                Dim E_Rate() As String = Split(temp, "|")
+                If (i > -1) Then DataGridView_ReceivedData.Rows.Add(E_Rate)
+                i += 1
+            End While ' Close stream
+            objReader.Close()
+        End If
+
+
+    End Sub
+
+    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button_Save.Click
+
+        If File.Exists(Application.StartupPath() + ".\Model.CFG") Then
+            Dim lFi As New System.IO.FileInfo(Application.StartupPath() + ".\Model.CFG")
+            lFi.Delete()
+            Dim sw As New System.IO.StreamWriter(Application.StartupPath() + ".\Model.CFG", True)
+            sw.Dispose()
+            sw.Close()
+        End If
+        Dim param As String = ""
+        Dim j As Integer = 0
+        Dim k As Integer = 0
+        Dim para As String
+
+        Try
+            param = ""
+            ' Stopping at Count - 2 leaves out the last grid row, the blank row kept for adding
+            ' entries.
+            For j = 0 To DataGridView_ReceivedData.Rows.Count - 2
+                For k = 0 To DataGridView_ReceivedData.Columns.Count - 1
+                    If Not TypeOf DataGridView_ReceivedData.CurrentRow.Cells(k).Value Is DBNull Then
+                        para = DataGridView_ReceivedData.Item(k, j).Value
+                    Else : para = ""
+                    End If
+                    ' The last column gets no trailing "|", e.g. "A|1|2|3|4".
+                    If k = DataGridView_ReceivedData.Columns.Count - 1 Then
+                        param += para
+                    Else : param += para + "|"
+                    End If
+                Next
+                param += vbCrLf
+                ' Each row is appended as soon as it is built, so an error part way keeps the rows
+                ' already written.
+                My.Computer.FileSystem.WriteAllText(".\Model.CFG", param, True)
+                param = ""
+            Next
+        Catch ex As Exception
+            MessageBox.Show(ex.Message.ToString)
+        End Try
+
+
+    End Sub
+
+    Private Sub EDIT_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        Button_Load.PerformClick()
+    End Sub
+End Class
