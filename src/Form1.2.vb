@@ -41,6 +41,36 @@ errorHandler:
 errorHandler:
         MsgBox("錯誤顯示！" & vbNewLine & ErrorToString())
     End Sub
+    ''' <summary>
+    ''' The sent side of the COM window: one hex line per frame written to SerialPort1, as the end of
+    ''' Sp_Receiving shows each received frame.
+    ''' </summary>
+    Public Sub TxTCom(ByVal data() As Byte)
+        If COM.Created Then
+            Dim all As String = ""
+            For Each c In data
+                all = all + String.Format("{0:X2} ", c)
+            Next
+            all &= vbNewLine
+            COM.RichTextBox2.Invoke(RecieveRefresh2, all)
+        End If
+    End Sub
+    ''' <summary>
+    ''' Shows a torque given in hundredths of kgf.cm in the unit chosen in Unit_ComboBox, with the
+    ''' factors button2_Click uses.
+    ''' </summary>
+    Public Function Torque_Unit(ByVal Torque As Integer) As String
+        Select Case Unit_ComboBox.SelectedIndex
+            Case 0
+                Return Format(Torque * (0.0980392156) / 100, "0.00")
+            Case 2
+                Return Format(Torque * (0.86805) / 100, "0.00")
+            Case 3
+                Return Format(Torque * (0.01) / 100, "0.00")
+            Case Else
+                Return Format(Torque / 100, "0.00")
+        End Select
+    End Function
 
 
     Dim Nullstr As String = "ID Can't be Null"

@@ -756,6 +756,36 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
+    ''' Decodes the controller's 48-byte 84 reply, laid out as SendRecordPacket builds the 84 frame
+    ''' without its RW byte: ID 5-24, date 25-28, pole 29, max and min RPM 30-33, ratio 34-35, max
+    ''' and min torque 36-39, maintenance count 40-42 and total count 43-45, high byte first.
+    ''' </summary>
+    Public Sub R_Mode_84(ByVal data() As Byte)
+        Try
+            Dim ID As String = System.Text.Encoding.ASCII.GetString(data, 5, 20)
+            BNKID1.Text = ID
+            Tool_ID_Text.Text = ID
+            Dim MaxRPM As Integer = data(30) * 256 + data(31)
+            Dim MinRPM As Integer = data(32) * 256 + data(33)
+            Dim GearRatio As Integer = data(34) * 256 + data(35)
+            Dim MaxT As Integer = data(36) * 256 + data(37)
+            Dim MinT As Integer = data(38) * 256 + data(39)
+            Dim MaintCounts As Integer = data(40) * 65536 + data(41) * 256 + data(42)
+            Dim TotalCounts As Integer = data(43) * 65536 + data(44) * 256 + data(45)
+            Tool.Label_Q.Text = Torque_Unit(MinT) & "/" & Torque_Unit(MaxT) & " " & Unit_ComboBox.Text
+            Tool.Label_RPM.Text = Format(MinRPM, "0000") & "/" & Format(MaxRPM, "0000")
+            Tool.Label_Pole.Text = data(29)
+            Tool.Label_Ratio.Text = Format(GearRatio / 100, "00.00")
+            Tool.TotalCount_TextBox.Text = TotalCounts
+            Tool.MaintCounts_TextBox.Text = MaintCounts
+            TotalCounts_NumericUpDown.Value = TotalCounts
+            MaintCounts_NumericUpDown.Value = MaintCounts
+        Catch ex As Exception
+            ErrorTxt.Text = ex.Message
+        End Try
+    End Sub
+
+    ''' <summary>
     ''' Adds one row comparing a tool reading with a meter reading. Xx and Yy are untyped, so Yy
     ''' must be a String at run time for Replace to bind.
     ''' </summary>

@@ -15,9 +15,5 @@ Partial Public Class Form1
 
     Private Delegate Sub CahngeTxt(ByVal txt As [String])
 
-    ''' <summary>
-    ''' Any target must be a Sub taking one String.
-    ''' </summary>
-    Delegate Sub RecieveRefreshMethodDelegate(ByVal [text] As [String])
 
 End Class
