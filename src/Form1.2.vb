@@ -59,7 +59,7 @@ errorHandler:
     ''' Shows a torque given in hundredths of kgf.cm in the unit chosen in Unit_ComboBox, with the
     ''' factors button2_Click uses.
     ''' </summary>
-    Public Function Torque_Unit(ByVal Torque As Integer) As String
+    Public Function Torque_Unit(ByVal Torque As Integer) As Double
         Select Case Unit_ComboBox.SelectedIndex
             Case 0
                 Return Format(Torque * (0.0980392156) / 100, "0.00")

@@ -30,7 +30,7 @@ Namespace TAS_NE.Host
         Private worker As Thread
         Private running As Boolean
 
-        Private Shared ReadOnly OnDataReceived As MethodInfo = GetType(SerialPort).GetMethod("OnDataReceived", BindingFlags.Instance Or BindingFlags.NonPublic)
+        Private Shared ReadOnly OnDataReceived As MethodInfo = GetType(SerialPort).GetMethod("OnDataReceived", BindingFlags.Instance Or BindingFlags.NonPublic, Nothing, New Type() {GetType(SerialDataReceivedEventArgs)}, Nothing)
         Private Shared ReadOnly CharsArgs As Object = Activator.CreateInstance(GetType(SerialDataReceivedEventArgs), BindingFlags.Instance Or BindingFlags.NonPublic, Nothing, New Object() {SerialData.Chars}, Nothing)
 
         Public Sub New(ByVal owners As Func(Of Object()))
