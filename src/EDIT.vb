@@ -29,10 +29,10 @@ Public Class EDIT
 
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button_Save.Click
 
-        If File.Exists(Application.StartupPath() + ".\Model.CFG") Then
-            Dim lFi As New System.IO.FileInfo(Application.StartupPath() + ".\Model.CFG")
+        If File.Exists(Application.StartupPath() + "\Model.CFG") Then
+            Dim lFi As New System.IO.FileInfo(Application.StartupPath() + "\Model.CFG")
             lFi.Delete()
-            Dim sw As New System.IO.StreamWriter(Application.StartupPath() + ".\Model.CFG", True)
+            Dim sw As New System.IO.StreamWriter(Application.StartupPath() + "\Model.CFG", True)
             sw.Dispose()
             sw.Close()
         End If

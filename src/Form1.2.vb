@@ -220,6 +220,14 @@ errorHandler:
             Label12.Text = "..."
         End If
     End Sub
+    Private Sub Unit_ComboBox_SelectedIndexChanged(sender As Object, e As EventArgs) Handles Unit_ComboBox.SelectedIndexChanged
+        ' Once a model is confirmed, its torque range shows in the new unit, as button2_Click shows it.
+        If button2.BackColor = Color.Green Then
+            MinTorque_Unit = Torque_Unit(MinTorque)
+            MaxTorque_Unit = Torque_Unit(MaxTorque)
+            Label_Q.Text = MinTorque_Unit & "/" & MaxTorque_Unit & " " & Unit_ComboBox.Text
+        End If
+    End Sub
     Private Sub buttonStart_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles buttonStart.Click
         If ComboBox_CommPort1.Text = "" Then
             ErrorTxt.ForeColor = Color.Red
@@ -311,6 +319,206 @@ errorHandler:
         End Try
     End Sub
     ''' <summary>
+    ''' One tick of a resending timer: the start frame for a mode. Cal_Start has no Try, so a
+    ''' closed port stops that timer here and shows why.
+    ''' </summary>
+    Sub Cal_Start_Cyc(ByVal Timer As System.Windows.Forms.Timer, ByVal Mode As Integer, ByVal ComScale As Integer)
+        Try
+            Cal_Start(Mode, ComScale, 0)
+        Catch ex As Exception
+            Timer.Enabled = False
+            ErrorTxt.Text = ex.Message
+        End Try
+    End Sub
+
+    Private Sub Cal_Msg_Err_Timer_Tick(sender As Object, e As EventArgs) Handles Cal_Msg_Err_Timer.Tick
+        ' No answer to a start frame within 4.5 s: stop resending and say so.
+        Cal_Msg_Err_Timer.Enabled = False
+        Cal_Start_Timer.Enabled = False
+        CYC_ID_Timer.Enabled = False
+        CYC_Intercept_Timer.Enabled = False
+        CYC_Slpoe_Timer.Enabled = False
+        CYC_Multiple_Timer.Enabled = False
+        CYC_Dynamic_Timer.Enabled = False
+        CYC_Static_Timer.Enabled = False
+        CYC_ResetMaintCount_Timer.Enabled = False
+        CYC_ResetTotalCount_Timer.Enabled = False
+        CYC_WriteSlope_Timer.Enabled = False
+        Mode86_Timer.Enabled = False
+        ErrorTxt.ForeColor = Color.Red
+        ErrorTxt.Text = DNR
+    End Sub
+
+    Private Sub Button5_Click_1(sender As Object, e As EventArgs) Handles Button5.Click
+        Mode = "Intercept"
+        Cal_Stauts = "Start"
+        CYC_Intercept_Timer.Enabled = True
+    End Sub
+
+    Private Sub CYC_Intercept_Timer_Tick(sender As Object, e As EventArgs) Handles CYC_Intercept_Timer.Tick
+        Cal_Start_Cyc(CYC_Intercept_Timer, 0, 0)
+    End Sub
+
+    Private Sub Button7_Click(sender As Object, e As EventArgs) Handles Button7.Click
+        Button7.Enabled = False
+        Button5.Enabled = True
+        ErrorTxt.Text = tcsi
+        CYC_SAVE_Timer.Enabled = True
+    End Sub
+
+    Private Sub ButtonX8_Click(sender As Object, e As EventArgs) Handles ButtonX8.Click
+        Mode = "Dynamic"
+        Cal_Stauts = "Start"
+        CYC_Dynamic_Timer.Enabled = True
+    End Sub
+
+    Private Sub CYC_Dynamic_Timer_Tick(sender As Object, e As EventArgs) Handles CYC_Dynamic_Timer.Tick
+        Cal_Start_Cyc(CYC_Dynamic_Timer, 3, 0)
+    End Sub
+
+    Private Sub ButtonX7_Click(sender As Object, e As EventArgs) Handles ButtonX7.Click
+        ButtonX7.Enabled = False
+        ButtonX8.Enabled = True
+        ErrorTxt.Text = tcsd
+        CYC_SAVE_Timer.Enabled = True
+    End Sub
+
+    Private Sub ButtonX10_Click(sender As Object, e As EventArgs) Handles ButtonX10.Click
+        Mode = "Static"
+        Cal_Stauts = "Start"
+        CYC_Static_Timer.Enabled = True
+    End Sub
+
+    Private Sub CYC_Static_Timer_Tick(sender As Object, e As EventArgs) Handles CYC_Static_Timer.Tick
+        Cal_Start_Cyc(CYC_Static_Timer, 4, 0)
+    End Sub
+
+    Private Sub ButtonX9_Click(sender As Object, e As EventArgs) Handles ButtonX9.Click
+        ButtonX9.Enabled = False
+        ButtonX10.Enabled = True
+        ErrorTxt.Text = CALEND
+        CYC_SAVE_Timer.Enabled = True
+    End Sub
+
+    Private Sub RadioButton1_CheckedChanged(sender As Object, e As EventArgs) Handles RadioButton1.CheckedChanged
+        If RadioButton1.Checked Then Directon = 0
+    End Sub
+
+    Private Sub RadioButton2_CheckedChanged(sender As Object, e As EventArgs) Handles RadioButton2.CheckedChanged
+        If RadioButton2.Checked Then Directon = 1
+    End Sub
+
+    Private Sub StepItem1_Click(sender As Object, e As EventArgs) Handles StepItem1.Click
+        SuperTabControl1.SelectedTab = Tab_Intercept
+    End Sub
+
+    Private Sub StepItem2_Click(sender As Object, e As EventArgs) Handles StepItem2.Click
+        SuperTabControl1.SelectedTab = Tab_Slope
+    End Sub
+
+    Private Sub StepItem3_Click(sender As Object, e As EventArgs) Handles StepItem3.Click
+        SuperTabControl1.SelectedTab = Tab_Multiple
+    End Sub
+
+    Private Sub Button6_Click(sender As Object, e As EventArgs) Handles Button6.Click
+        ' Sp_Receiving takes the 82 readings into TextBox7/TextBox8 while Button6 has color table 7.
+        Mode = "Slope"
+        Cal_Stauts = "Start"
+        Slope_Calibration_Step = 1
+        Get_Slope = False
+        Slope_Sim = False
+        Button6.ColorTable = CType(7, DevComponents.DotNetBar.eButtonColor)
+        CYC_Slpoe_Timer.Enabled = True
+    End Sub
+
+    Private Sub CYC_Slpoe_Timer_Tick(sender As Object, e As EventArgs) Handles CYC_Slpoe_Timer.Tick
+        Cal_Start_Cyc(CYC_Slpoe_Timer, 1, 0)
+    End Sub
+
+    ''' <summary>
+    ''' Sends one slope sample: the calibration torque, the tool's five torque digits as received,
+    ''' the meter's reading as the digit places of 000.00 and the reference slope.
+    ''' </summary>
+    Sub Send_Slope_Sample(ByVal Reading As String)
+        Reading = Format(Val(Reading), "000.00")
+        Mode_82_100 = Mid(Reading, 1, 1)
+        Mode_82_10 = Mid(Reading, 2, 1)
+        Mode_82_1 = Mid(Reading, 3, 1)
+        Mode_82_01 = Mid(Reading, 5, 1)
+        Mode_82_001 = Mid(Reading, 6, 1)
+        SendMode82Response(NumericUpDown2.Value, Torque(0), Torque(1), Torque(2), Torque(3), Torque(4), Asc(Mode_82_100), Asc(Mode_82_10), Asc(Mode_82_1), Asc(Mode_82_01), Asc(Mode_82_001), NumericUpDown1.Value)
+        Get_Slope = False
+        Slope_Sim = False
+    End Sub
+
+    Private Sub ButtonX1_Click(sender As Object, e As EventArgs) Handles ButtonX1.Click
+        Send_Slope_Sample(TextBox6.Text)
+        ' With two points the second sample is read at step 3 (TextBox8, TextBox9).
+        Slope_Calibration_Step = If(CheckBoxX2.Checked, 3, 2)
+    End Sub
+
+    Private Sub ButtonX3_Click(sender As Object, e As EventArgs) Handles ButtonX3.Click
+        Send_Slope_Sample(TextBox9.Text)
+        Slope_Calibration_Step = 4
+    End Sub
+
+    Private Sub CheckBoxX1_CheckedChanged(sender As Object, e As EventArgs) Handles CheckBoxX1.CheckedChanged, CheckBoxX2.CheckedChanged
+        ' Panel2 holds sample 2, used by the two-point calibration only.
+        Panel2.Visible = CheckBoxX2.Checked
+    End Sub
+
+    Private Sub ButtonX6_Click(sender As Object, e As EventArgs) Handles ButtonX6.Click
+        Slope_Calibration_Step = 1
+        Get_Slope = False
+        Slope_Sim = False
+        TextBox6.Text = ""
+        TextBox7.Text = ""
+        TextBox8.Text = ""
+        TextBox9.Text = ""
+        NumericUpDown1.Enabled = False
+        StepItem2.Value = 0
+        ProgressBarX2.Value = 0
+        Label12.Text = "..."
+    End Sub
+
+    Private Sub Button8_Click(sender As Object, e As EventArgs) Handles Button8.Click
+        ErrorTxt.Text = tcss
+        CYC_SAVE_Timer.Enabled = True
+    End Sub
+
+    Private Sub Tab_Slope_Click(sender As Object, e As EventArgs) Handles Tab_Slope.Click
+        ' The slope tab opens on the first step, so a meter reading lands in sample 1.
+        If Slope_Calibration_Step = 0 Then Slope_Calibration_Step = 1
+    End Sub
+
+    Private Sub CheckBoxX3_CheckedChanged(sender As Object, e As EventArgs) Handles CheckBoxX3.CheckedChanged
+        If CheckBoxX3.Checked Then Mode_86_RW = 0
+    End Sub
+
+    Private Sub CheckBoxX6_CheckedChanged(sender As Object, e As EventArgs) Handles CheckBoxX6.CheckedChanged
+        If CheckBoxX6.Checked Then Mode_86_RW = 1
+    End Sub
+
+    Private Sub ButtonX12_Click(sender As Object, e As EventArgs) Handles ButtonX12.Click
+        Mode = "WriteSlope"
+        ButtonX12.Enabled = False
+        CYC_WriteSlope_Timer.Enabled = True
+    End Sub
+
+    Private Sub CYC_WriteSlope_Timer_Tick(sender As Object, e As EventArgs) Handles CYC_WriteSlope_Timer.Tick
+        Cal_Start_Cyc(CYC_WriteSlope_Timer, 6, 0)
+    End Sub
+
+    Private Sub Mode86_Timer_Tick(sender As Object, e As EventArgs) Handles Mode86_Timer.Tick
+        SendSlopeValue(Mode_86_RW)
+    End Sub
+
+    Private Sub FM_Timer_Tick(sender As Object, e As EventArgs) Handles FM_Timer.Tick
+        Label46.Text = FM_Slope
+        Label47.Text = TextBox11.Text
+    End Sub
+
+    ''' <summary>
     ''' Inside this method the parameters Mode and ComScale shadow the Mode field and the ComScale
     ''' combo box, so bytes 7 and 8 take the Integer arguments. There is no Try here: a value above
     ''' 255 or a closed port throws to the caller.
@@ -369,7 +577,7 @@ errorHandler:
             byteBuffer(4) = &H0
             byteBuffer(5) = CalibrateStatus
             byteBuffer(6) = CalibrateStatus
-            SerialPort1.Write(byteBuffer, 0, 6)
+            SerialPort1.Write(byteBuffer, 0, 7)
             ListBox1.Items.Add("Mode-81 Rsp")
             TxTCom(byteBuffer)
         Catch ex As Exception

@@ -252,6 +252,117 @@ Partial Public Class Form1
         End Try
 
     End Sub
+    ''' <summary>
+    ''' The mode number the controller carries in byte 7 of the 80 frames and echoes in byte 6, as
+    ''' Sp_Receiving expects it for each Mode: Intercept 0, Slope 1, Multiple 2, Dynamic 3, Static 4,
+    ''' reset 5, the record and slope read/write 6.
+    ''' </summary>
+    Function Mode_Number() As Integer
+        Select Case Mode
+            Case "Intercept" : Return 0
+            Case "Slope" : Return 1
+            Case "Multiple" : Return 2
+            Case "Dynamic" : Return 3
+            Case "Static" : Return 4
+            Case "REST" : Return 5
+            Case Else : Return 6
+        End Select
+    End Function
+
+    Private Sub ButtonX4_Click(sender As Object, e As EventArgs) Handles ButtonX4.Click
+        ' Read: the start frame goes out until the FC ack, then CYC_ID_Timer asks for the record.
+        Mode = "ID"
+        Cal_Start_Timer.Enabled = True
+    End Sub
+
+    Private Sub Cal_Start_Timer_Tick(sender As Object, e As EventArgs) Handles Cal_Start_Timer.Tick
+        Cal_Start_Cyc(Cal_Start_Timer, 6, 0)
+    End Sub
+
+    Private Sub CYC_ID_Timer_Tick(sender As Object, e As EventArgs) Handles CYC_ID_Timer.Tick
+        Try
+            SendRecordPacket(0)
+        Catch ex As Exception
+            CYC_ID_Timer.Enabled = False
+            ErrorTxt.Text = ex.Message
+        End Try
+    End Sub
+
+    Private Sub ButtonX5_Click(sender As Object, e As EventArgs) Handles ButtonX5.Click
+        ' Write: the ID goes out as the 20 characters of BNKID1; an empty one is not sent.
+        If BNKID1.Text.Trim = "" Then
+            ErrorTxt.ForeColor = Color.Red
+            MsgBox(Nullstr)
+            Exit Sub
+        End If
+        Try
+            SendRecordPacket(1)
+        Catch ex As Exception
+            ErrorTxt.Text = ex.Message
+        End Try
+    End Sub
+
+    Private Sub Tool_ID_Text_TextChanged(sender As Object, e As EventArgs) Handles Tool_ID_Text.TextChanged
+        ' Tool_ID_Text lies over the hidden BNKID1; the frame needs all 20 characters.
+        BNKID1.Text = Tool_ID_Text.Text.PadRight(20)
+    End Sub
+
+    Private Sub ButtonX11_Click(sender As Object, e As EventArgs) Handles ButtonX11.Click
+        Mode = "REST"
+        CheckBox7.Checked = False
+        Tool.FastenStatus_Label.Text = FTC
+        ButtonX11.Enabled = False
+        ButtonX14.Enabled = False
+        CYC_ResetMaintCount_Timer.Enabled = True
+    End Sub
+
+    Private Sub ButtonX14_Click(sender As Object, e As EventArgs) Handles ButtonX14.Click
+        Mode = "REST"
+        CheckBox7.Checked = False
+        Tool.FastenStatus_Label.Text = TCC
+        ButtonX11.Enabled = False
+        ButtonX14.Enabled = False
+        CYC_ResetTotalCount_Timer.Enabled = True
+    End Sub
+
+    Private Sub CYC_ResetMaintCount_Timer_Tick(sender As Object, e As EventArgs) Handles CYC_ResetMaintCount_Timer.Tick
+        ' Reset mode 5; the scale byte names the count: 0 maintenance, 1 total.
+        Cal_Start_Cyc(CYC_ResetMaintCount_Timer, 5, 0)
+    End Sub
+
+    Private Sub CYC_ResetTotalCount_Timer_Tick(sender As Object, e As EventArgs) Handles CYC_ResetTotalCount_Timer.Tick
+        Cal_Start_Cyc(CYC_ResetTotalCount_Timer, 5, 1)
+    End Sub
+
+    Private Sub Button_P_RESET_Click(sender As Object, e As EventArgs) Handles Button_P_RESET.Click
+        ' The record is written with its reset byte set.
+        Try
+            SendRecordPacket(1, 1)
+        Catch ex As Exception
+            ErrorTxt.Text = ex.Message
+        End Try
+    End Sub
+
+    Private Sub ButtonX2_Click(sender As Object, e As EventArgs) Handles ButtonX2.Click, ButtonX13.Click
+        CYC_Leave_Timer.Enabled = True
+    End Sub
+
+    Private Sub CYC_Leave_Timer_Tick(sender As Object, e As EventArgs) Handles CYC_Leave_Timer.Tick
+        ' Resent until the mode's branch in Sp_Receiving sees the FB 00 ack.
+        Cal_Leave(Mode_Number())
+    End Sub
+
+    Private Sub CYC_SAVE_Timer_Tick(sender As Object, e As EventArgs) Handles CYC_SAVE_Timer.Tick
+        ' Resent until the mode's branch in Sp_Receiving sees the FB FA ack.
+        Cal_End(Mode_Number())
+    End Sub
+
+    Private Sub Auto_re_Timer_Tick(sender As Object, e As EventArgs) Handles Auto_re_Timer.Tick
+        ' Sp_Receiving enables it while the meter port is closed and CheckBox3 is ticked.
+        If Not serialPort2.IsOpen Then SerialPortOpen2()
+        If serialPort2.IsOpen Then Auto_re_Timer.Enabled = False
+    End Sub
+
     Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ExpandablePanel1.Expanded = False
         ExpandablePanel2.Expanded = False

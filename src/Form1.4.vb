@@ -755,6 +755,13 @@ Partial Public Class Form1
 
     End Sub
 
+    Private Sub KTM1000_D_Timer_Tick(sender As Object, e As EventArgs) Handles KTM1000_D_Timer.Tick
+        ' One-shot: the positive KTM-1000 line that Sp_Receiving2 kept in strIncoming2 gives its
+        ' value as the negative path does, seven characters from position 9.
+        KTM1000_D_Timer.Enabled = False
+        serialPort2txt.Text = Microsoft.VisualBasic.Mid(strIncoming2, 9, 7)
+    End Sub
+
     ''' <summary>
     ''' Decodes the controller's 48-byte 84 reply, laid out as SendRecordPacket builds the 84 frame
     ''' without its RW byte: ID 5-24, date 25-28, pole 29, max and min RPM 30-33, ratio 34-35, max

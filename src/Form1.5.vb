@@ -218,6 +218,52 @@ Partial Public Class Form1
 
 
 
+    Private Sub CYC_Multiple_Timer_Tick(sender As Object, e As EventArgs) Handles CYC_Multiple_Timer.Tick
+        ' Resent until the "Multiple" branch of Sp_Receiving sees the ack with 2 in byte 6.
+        Cal_Start_Cyc(CYC_Multiple_Timer, 2, Val(ComScale.Text))
+    End Sub
+
+    Private Sub add_data_KTM1000_Timer_Tick(sender As Object, e As EventArgs) Handles add_data_KTM1000_Timer.Tick
+        ' One-shot: SendMode83Frame arms it for KTM-1000 instead of adding the row at once.
+        add_data_KTM1000_Timer.Enabled = False
+        If Count_Begin_Real >= 1 And Count_Begin_Real <= 10 Then
+            adddata(Controls.Find("CTDStorque" & Count_Begin_Real, True)(0).Text, Controls.Find("TMStorque" & Count_Begin_Real, True)(0).Text)
+            chartRE()
+        End If
+    End Sub
+
+    Private Sub Sam_Msg_Err_Timer_Tick(sender As Object, e As EventArgs) Handles Sam_Msg_Err_Timer.Tick
+        ' One-shot: the meter's reading for the current sample is still missing.
+        Sam_Msg_Err_Timer.Enabled = False
+        ErrorTxt.ForeColor = Color.Red
+        ErrorTxt.Text = miss
+    End Sub
+
+    Private Sub CheckBox2_CheckedChanged(sender As Object, e As EventArgs) Handles CheckBox2.CheckedChanged
+        ' WaitSave: one_sec_Tick ends a set only after Save is pressed.
+        Button_Save.Visible = CheckBox2.Checked
+    End Sub
+
+    Private Sub Button_Save_Click(sender As Object, e As EventArgs) Handles Button_Save.Click
+        Button_Save_Flag = True
+    End Sub
+
+    Private Sub Wait_4s_Timer_Tick(sender As Object, e As EventArgs) Handles Wait_4s_Timer.Tick
+        ' One-shot: in the auto run the last sample of a set is saved 4 s after it came.
+        Wait_4s_Timer.Enabled = False
+        Button_Save_Flag = True
+    End Sub
+
+    Private Sub Button4_Click(sender As Object, e As EventArgs) Handles Button4.Click
+        ' ModeSave: saves the multi-point mode.
+        Mode = "Multiple"
+        CYC_SAVE_Timer.Enabled = True
+    End Sub
+
+    Private Sub Excel_Button_Click(sender As Object, e As EventArgs) Handles Excel_Button.Click
+        DataGridViewExportToExcel(DataGridView_ReceivedData, "Report_", True)
+    End Sub
+
     Public Sub GetSerialPortNames1()
 
         ' Get a list of serial port names.

@@ -171,6 +171,22 @@ Partial Public Class Form1
         End Select
     End Sub
 
+    Private Sub ToolStripButton4_Click(sender As Object, e As EventArgs) Handles ToolStripButton4.Click
+        Tool.Show()
+    End Sub
+
+    Private Sub ToolStripButton7_Click(sender As Object, e As EventArgs) Handles ToolStripButton7.Click
+        EDIT.Show()
+    End Sub
+
+    Private Sub Button9_Click(sender As Object, e As EventArgs) Handles Button9.Click
+        ' The virtual meter's reading enters as a meter line would: the line in strIncoming2 and
+        ' ListBox2, the value in serialPort2txt.
+        strIncoming2 = "Virtual " & Format(NumericUpDown5.Value, "000.00") & " kgf.cm"
+        ListBox2.Items.Add(strIncoming2)
+        serialPort2txt.Text = Format(NumericUpDown5.Value, "000.00")
+    End Sub
+
     Private Sub ToolStripButton1_Click(sender As Object, e As EventArgs) Handles ToolStripButton1.Click
         ' The file holds one line of six fields split by "|": TextBox1, three list indexes, then
         ' BNKID1 and BNKID2, for example "OP1|2|0|3|A1|B2". The loader reads the fields by

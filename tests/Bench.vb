@@ -72,6 +72,12 @@ Public Class Bench
     Public Sub NewForm()
         Ui(Sub()
                If Form IsNot Nothing Then
+                   ' Form1 has no Dispose of its own for its components, so its timers and ports are
+                   ' stopped here before the next test's form starts.
+                   For Each c In CType(Member("components"), System.ComponentModel.IContainer).Components
+                       If TypeOf c Is Windows.Forms.Timer Then CType(c, Windows.Forms.Timer).Enabled = False
+                       If TypeOf c Is IO.Ports.SerialPort Then CType(c, IO.Ports.SerialPort).Close()
+                   Next
                    Form.Close()
                    Global.TAS_NE.My.MyProject.Forms.Form1 = Nothing
                    Global.TAS_NE.My.MyProject.Forms.COM = Nothing
@@ -140,6 +146,13 @@ Public Class Bench
         benchProcess.StandardInput.WriteLine(command)
         benchProcess.StandardInput.Flush()
     End Sub
+
+    ''' <summary>The bench's last output line that contains the text, or Nothing.</summary>
+    Public Function BenchLine(ByVal text As String) As String
+        SyncLock benchOutput
+            Return benchOutput.LastOrDefault(Function(l) l.Contains(text))
+        End SyncLock
+    End Function
 
     Public Function BenchSaid(ByVal text As String) As Boolean
         SyncLock benchOutput
