@@ -29,6 +29,8 @@ Partial Class EDIT
         Me.Column3 = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.Column4 = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.Column5 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Column6 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Column7 = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.Panel18 = New System.Windows.Forms.Panel()
         Me.Button_Save = New System.Windows.Forms.Button()
         Me.Button_Load = New System.Windows.Forms.Button()
@@ -41,7 +43,7 @@ Partial Class EDIT
         Me.DataGridView_ReceivedData.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.Fill
         Me.DataGridView_ReceivedData.BackgroundColor = System.Drawing.Color.White
         Me.DataGridView_ReceivedData.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.DataGridView_ReceivedData.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.Column1, Me.Column2, Me.Column3, Me.Column4, Me.Column5})
+        Me.DataGridView_ReceivedData.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.Column1, Me.Column2, Me.Column3, Me.Column4, Me.Column5, Me.Column6, Me.Column7})
         Me.DataGridView_ReceivedData.Dock = System.Windows.Forms.DockStyle.Fill
         Me.DataGridView_ReceivedData.Location = New System.Drawing.Point(0, 56)
         Me.DataGridView_ReceivedData.Name = "DataGridView_ReceivedData"
@@ -56,23 +58,33 @@ Partial Class EDIT
         '
         'Column2
         '
-        Me.Column2.HeaderText = "Ratio"
+        Me.Column2.HeaderText = "Pole"
         Me.Column2.Name = "Column2"
         '
         'Column3
         '
-        Me.Column3.HeaderText = "RPM_HI"
+        Me.Column3.HeaderText = "RPM_Max"
         Me.Column3.Name = "Column3"
         '
         'Column4
         '
-        Me.Column4.HeaderText = "RPM_HO"
+        Me.Column4.HeaderText = "RPM_Min"
         Me.Column4.Name = "Column4"
         '
         'Column5
         '
-        Me.Column5.HeaderText = "RPM_Total"
+        Me.Column5.HeaderText = "Ratio"
         Me.Column5.Name = "Column5"
+        '
+        'Column6
+        '
+        Me.Column6.HeaderText = "Torque_Max(N.m)"
+        Me.Column6.Name = "Column6"
+        '
+        'Column7
+        '
+        Me.Column7.HeaderText = "Torque_Min(N.m)"
+        Me.Column7.Name = "Column7"
         '
         'Panel18
         '
@@ -133,4 +145,6 @@ Partial Class EDIT
     Friend WithEvents Column3 As DataGridViewTextBoxColumn
     Friend WithEvents Column4 As DataGridViewTextBoxColumn
     Friend WithEvents Column5 As DataGridViewTextBoxColumn
+    Friend WithEvents Column6 As DataGridViewTextBoxColumn
+    Friend WithEvents Column7 As DataGridViewTextBoxColumn
 End Class

@@ -242,6 +242,10 @@ errorHandler:
             Button6.Enabled = True
             ButtonX4.Enabled = True
             ButtonX12.Enabled = True
+            ButtonX8.Enabled = True
+            ButtonX10.Enabled = True
+            ButtonX11.Enabled = True
+            ButtonX14.Enabled = True
         ElseIf buttonStart.BackColor = Color.Green Then
             buttonStart.BackColor = Color.Red
             buttonStart.Text = "OPEN"
@@ -453,13 +457,17 @@ errorHandler:
 
     Private Sub ButtonX1_Click(sender As Object, e As EventArgs) Handles ButtonX1.Click
         Send_Slope_Sample(TextBox6.Text)
+        ButtonX1.Enabled = False
         ' With two points the second sample is read at step 3 (TextBox8, TextBox9).
         Slope_Calibration_Step = If(CheckBoxX2.Checked, 3, 2)
+        Button8.Enabled = Not CheckBoxX2.Checked
     End Sub
 
     Private Sub ButtonX3_Click(sender As Object, e As EventArgs) Handles ButtonX3.Click
         Send_Slope_Sample(TextBox9.Text)
+        ButtonX3.Enabled = False
         Slope_Calibration_Step = 4
+        Button8.Enabled = True
     End Sub
 
     Private Sub CheckBoxX1_CheckedChanged(sender As Object, e As EventArgs) Handles CheckBoxX1.CheckedChanged, CheckBoxX2.CheckedChanged

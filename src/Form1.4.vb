@@ -485,6 +485,7 @@ Partial Public Class Form1
 
                             Label12.Text = srtc
                             NumericUpDown1.Enabled = True
+                            ButtonX1.Enabled = True
                             StepItem2.Value = 75
                             ProgressBarX2.Value = 75
 
@@ -502,6 +503,7 @@ Partial Public Class Form1
 
                             Label12.Text = srtc
                             NumericUpDown1.Enabled = True
+                            ButtonX3.Enabled = True
                             StepItem2.Value = 75
                             ProgressBarX2.Value = 75
 

@@ -105,7 +105,16 @@ Public Class Bench
 
     ''' <summary>Polls a condition on the UI thread until it holds; fails after the timeout.</summary>
     Public Sub Until(ByVal condition As Func(Of Boolean), ByVal what As String, Optional ByVal seconds As Integer = 10)
-        WaitFor(Function() Ui(condition), what, seconds)
+        Try
+            WaitFor(Function() Ui(condition), what, seconds)
+        Catch ex As TimeoutException
+            SyncLock benchOutput
+                Console.WriteLine(String.Join(vbLf, benchOutput))
+            End SyncLock
+            Console.WriteLine("COM in: " & Ui(Function() Global.TAS_NE.My.MyProject.Forms.COM.RichTextBox1.Text))
+            Console.WriteLine("COM out: " & Ui(Function() Global.TAS_NE.My.MyProject.Forms.COM.RichTextBox2.Text))
+            Throw
+        End Try
     End Sub
 
     Private Shared Sub WaitFor(ByVal condition As Func(Of Boolean), ByVal what As String, Optional ByVal seconds As Integer = 10)

@@ -100,3 +100,23 @@ Public Class ToolRecordTests
         Assert.DoesNotContain("5D 4E 84", b.Ui(Function() Global.TAS_NE.My.MyProject.Forms.COM.RichTextBox2.Text))
     End Sub
 End Class
+
+<Collection("Bench")>
+Public Class ToolWindowTests
+    Private ReadOnly b As Bench
+
+    Public Sub New(ByVal bench As Bench)
+        b = bench
+        b.NewForm()
+    End Sub
+
+    <Fact>
+    Public Sub ToolStripButtons_ShowToolWindowAndToolManagerWithModels()
+        b.Ui(Sub() b.Form.ToolStripButton4.PerformClick())
+        Assert.True(b.Ui(Function() Global.TAS_NE.My.MyProject.Forms.Tool.Visible))
+        b.Ui(Sub() b.Form.ToolStripButton7.PerformClick())
+        Dim models = IO.File.ReadAllLines("Model.CFG")
+        Assert.Equal(models(0).Split("|"c)(0), b.Ui(Function() Global.TAS_NE.My.MyProject.Forms.EDIT.DataGridView_ReceivedData.Rows(0).Cells(0).Value.ToString()))
+        Assert.Equal(models.Length + 1, b.Ui(Function() Global.TAS_NE.My.MyProject.Forms.EDIT.DataGridView_ReceivedData.Rows.Count))
+    End Sub
+End Class
