@@ -436,7 +436,8 @@ errorHandler:
     End Sub
 
     Private Sub CYC_Slpoe_Timer_Tick(sender As Object, e As EventArgs) Handles CYC_Slpoe_Timer.Tick
-        Cal_Start_Cyc(CYC_Slpoe_Timer, 1, 0)
+        ' The calibration torque goes out as the scale; the controller's 82 frames carry it in byte 5.
+        Cal_Start_Cyc(CYC_Slpoe_Timer, 1, NumericUpDown2.Value)
     End Sub
 
     ''' <summary>

@@ -204,7 +204,7 @@ Module Device
         Return Seal(frame)
     End Function
 
-    ' One fastening: the controller's frame for its mode, then the meter's line 300 ms later.
+    ' One fastening: the meter's line, then the controller's frame for its mode 600 ms later.
     Public Sub Fasten(torque As Double)
         Dim text = torque.ToString("000.00", CultureInfo.InvariantCulture)
         If torque < 0 OrElse text.Length <> 6 Then
@@ -241,7 +241,7 @@ Module Device
         If frame Is Nothing Then
             Log($"  no controller frame in mode {ModeName(Mode)}")
         Else
-            SendController(Seal(frame), 300, what)
+            SendController(Seal(frame), 600, what)
         End If
     End Sub
 
