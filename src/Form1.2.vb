@@ -656,7 +656,7 @@ errorHandler:
                 End If
             Next
             Dim Torque_Count As Double
-            Dim CTDSTorque As String = ""
+            Dim CTDSTorque As String = ComScale.Text
             ' Under Option Strict Off, comparing SampleSize.Text with an Integer is numeric. When
             ' this scale's sample count is reached and another scale remains, the next scale is
             ' selected and sent.
@@ -674,8 +674,7 @@ errorHandler:
             ByteBuffer(2) = &H83          'Function code
             ByteBuffer(3) = &HD           'Length
             ByteBuffer(4) = &H0
-            ' If neither branch set CTDSTorque, the empty string fails conversion to Byte and the
-            ' catch reports KVNF before anything is written.
+            ' If neither branch changed CTDSTorque, the frame carries the current scale.
             ByteBuffer(5) = CTDSTorque
             ByteBuffer(6) = Torque(0)
             ByteBuffer(7) = Torque(1)

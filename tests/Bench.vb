@@ -59,6 +59,8 @@ Public Class Bench
 
     Private Function Launch(ByVal file As String, ByVal args As String) As Process
         Dim info As New ProcessStartInfo(file, args) With {.UseShellExecute = False, .RedirectStandardInput = True, .RedirectStandardOutput = True}
+        ' The immediate serial reads are the program's, not the bench's (stubs/shim/modemshim.c).
+        info.EnvironmentVariables.Remove("SERIAL_READ_NOWAIT")
         Dim p = Process.Start(info)
         AddHandler p.OutputDataReceived, Sub(s, e)
                                              If e.Data IsNot Nothing Then SyncLock benchOutput : benchOutput.Add(e.Data) : End SyncLock
@@ -126,19 +128,19 @@ Public Class Bench
     End Sub
 
     ''' <summary>
-    ''' Runs a click that opens a modal message box, answers the box with OK and returns its text.
-    ''' A WinForms timer does the answering: it ticks inside the box's own modal loop.
+    ''' Runs a click that opens a modal box and answers the box; returns what answer returned. A
+    ''' WinForms timer does the answering: it ticks inside the box's own modal loop.
     ''' </summary>
-    Public Function AnswerMessageBox(ByVal click As Action, Optional ByVal seconds As Integer = 10) As String
-        Dim text As String = Nothing
+    Private Function AnswerModal(ByVal click As Action, ByVal answer As Func(Of Form, String), ByVal seconds As Integer) As String
+        Dim result As String = Nothing
         Ui(Sub()
                Dim timer As New Windows.Forms.Timer With {.Interval = 100}
                AddHandler timer.Tick, Sub()
-                                          For Each f As Form In Application.OpenForms
-                                              If f.GetType().Name = "MessageBoxForm" Then
+                                          For Each f In Application.OpenForms.Cast(Of Form)().ToArray()
+                                              Dim r = answer(f)
+                                              If r IsNot Nothing Then
                                                   timer.Stop()
-                                                  text = CStr(f.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(f))
-                                                  f.Close()
+                                                  result = r
                                                   Return
                                               End If
                                           Next
@@ -146,9 +148,30 @@ Public Class Bench
                timer.Start()
            End Sub)
         Post(click)
-        WaitFor(Function() text IsNot Nothing, "a message box", seconds)
-        Return text
+        WaitFor(Function() result IsNot Nothing, "a modal box", seconds)
+        Return result
     End Function
+
+    ''' <summary>Answers the message box that the click opens with OK; returns its text.</summary>
+    Public Function AnswerMessageBox(ByVal click As Action, Optional ByVal seconds As Integer = 10) As String
+        Return AnswerModal(click, Function(f)
+                                      If f.GetType().Name <> "MessageBoxForm" Then Return Nothing
+                                      Dim text = CStr(f.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(f))
+                                      f.Close()
+                                      Return text
+                                  End Function, seconds)
+    End Function
+
+    ''' <summary>Types the text into the input box that the click opens and presses OK.</summary>
+    Public Sub AnswerInputBox(ByVal click As Action, ByVal text As String)
+        AnswerModal(click, Function(f)
+                               Dim box = f.Controls.OfType(Of TextBox)().FirstOrDefault()
+                               If f.GetType() IsNot GetType(Form) OrElse box Is Nothing OrElse f.AcceptButton Is Nothing Then Return Nothing
+                               box.Text = text
+                               f.AcceptButton.PerformClick()
+                               Return text
+                           End Function, 10)
+    End Sub
 
     ''' <summary>Sends a command line to the bench stand-in (fasten 12.34, raw ..., meterline ...).</summary>
     Public Sub Send(ByVal command As String)

@@ -9,7 +9,7 @@ dotnet build stubs/Bench/Bench.vbproj -nologo -v q || exit 1
 gcc -shared -fPIC -o stubs/shim/modemshim.so stubs/shim/modemshim.c -ldl || exit 1
 runner=$(ls ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe)
 cd tests/bin/Debug/net48
-LD_PRELOAD=$root/stubs/shim/modemshim.so MONO_IOMAP=all xvfb-run -a -s "-screen 0 1600x1000x24" \
+LD_PRELOAD=$root/stubs/shim/modemshim.so SERIAL_READ_NOWAIT=1 MONO_IOMAP=all xvfb-run -a -s "-screen 0 1600x1000x24" \
   mono "$runner" TASNE.Tests.dll -noappdomain -parallel none "$@" 2>&1 | tee /tmp/tasne-tests.log
 summary=$(grep -E "^=== TEST EXECUTION SUMMARY|Total: [0-9]+" /tmp/tasne-tests.log | tail -1)
 total=$(sed -E 's/.*Total: ([0-9]+).*/\1/' <<<"$summary")

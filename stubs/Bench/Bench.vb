@@ -8,8 +8,8 @@
 '
 ' It answers the frames the program sends as Sp_Receiving expects them (Device.vb) and prints
 ' every frame received and sent as hex, one line each. Commands on standard input, one a line:
-'   fasten <torque>     a fastening of <torque> kgf.cm: the meter's line for that torque, then
-'                       the controller frame for the current mode 600 ms later
+'   fasten <torque>     a fastening of <torque> kgf.cm: the controller frame for the current
+'                       mode and the meter's line for that torque (meter first in slope mode)
 '   meter <model>       KTM-1000, FUTEK-IHH500 or another meter (KTM-6 ... KTM-250)
 '   silent on|off       the controller stops/resumes answering (shows the program's timeouts)
 '   raw <hex bytes>     writes those bytes to the controller port as one frame

@@ -142,6 +142,7 @@ Module Device
                     Scale = f(8)
                     Direction = f(9)
                     SendController(ack, 0, "start ack")
+                    If Mode = 2 Then MultiCount = 0
                     If Mode = 5 Then ResetCount(Scale)
                 ElseIf f(5) = &HFB AndAlso (f(6) = &HFA OrElse f(6) = 0) Then
                     SendController(ack, 0, If(f(6) = &HFA, "save ack", "leave ack"))
@@ -204,7 +205,7 @@ Module Device
         Return Seal(frame)
     End Function
 
-    ' One fastening: the meter's line, then the controller's frame for its mode 600 ms later.
+    ' One fastening: the controller's frame for its mode and the meter's line for the same torque.
     Public Sub Fasten(torque As Double)
         Dim text = torque.ToString("000.00", CultureInfo.InvariantCulture)
         If torque < 0 OrElse text.Length <> 6 Then
@@ -235,12 +236,16 @@ Module Device
                 frame(11) = CByte(MultiCount)
                 what = $"multi-point torque {text}, count {MultiCount}"
         End Select
-        ' The meter's line goes first: the slope step counts as ready only when the meter's reading
-        ' is in before the tool's 82 frame, and the multi-point slot wants both within ShortR.
-        SendMeter(MeterLine(torque), DateTime.UtcNow)
         If frame Is Nothing Then
             Log($"  no controller frame in mode {ModeName(Mode)}")
+            SendMeter(MeterLine(torque), DateTime.UtcNow)
+        ElseIf Mode = 2 Then
+            ' Multi-point: the 83 frame names the sample (its count), so it goes first; the meter's
+            ' line follows at once, to be in its slot before ShortR looks 500 ms after the frame.
+            SendMeter(MeterLine(torque), SendController(Seal(frame), 0, what).AddMilliseconds(100))
         Else
+            ' The slope step counts as ready only when the meter's reading is in before the 82 frame.
+            SendMeter(MeterLine(torque), DateTime.UtcNow)
             SendController(Seal(frame), 600, what)
         End If
     End Sub

@@ -10,14 +10,23 @@
  * of a device without modem lines) it reports success instead; TIOCMGET then reads back
  * DSR|CTS|CD, as from a connected device. Every other call is passed through unchanged.
  *
+ * It also stands in for a Windows serial read of "what is waiting": in a process started with
+ * SERIAL_READ_NOWAIT=1 (the program's, not the bench's), a wait for input on a serial port
+ * (poll for POLLIN on one terminal) answers at once as ready. Mono's SerialPort.ReadExisting
+ * with nothing waiting then returns "" as on Windows, instead of waiting ReadTimeout and
+ * throwing TimeoutException; reads the program makes after BytesToRead > 0 are unchanged.
+ *
  * Build: gcc -shared -fPIC -o modemshim.so modemshim.c -ldl
  * Use:   LD_PRELOAD=/work/main/stubs/shim/modemshim.so mono Program.exe
  */
 #define _GNU_SOURCE
 #include <dlfcn.h>
 #include <errno.h>
+#include <poll.h>
 #include <stdarg.h>
+#include <stdlib.h>
 #include <sys/ioctl.h>
+#include <unistd.h>
 
 typedef int (*ioctl_fn)(int, unsigned long, void *);
 
@@ -45,4 +54,21 @@ int ioctl(int fd, unsigned long request, ...)
         return 0;
     }
     return rc;
+}
+
+typedef int (*poll_fn)(struct pollfd *, nfds_t, int);
+
+int poll(struct pollfd *fds, nfds_t nfds, int timeout)
+{
+    static poll_fn real_poll;
+    const char *nowait = getenv("SERIAL_READ_NOWAIT");
+
+    if (!real_poll)
+        real_poll = (poll_fn)dlsym(RTLD_NEXT, "poll");
+    if (nowait && *nowait == '1' && nfds == 1 && fds[0].fd > 2 &&
+        fds[0].events == POLLIN && isatty(fds[0].fd)) {
+        fds[0].revents = POLLIN;
+        return 1;
+    }
+    return real_poll(fds, nfds, timeout);
 }
