@@ -797,6 +797,24 @@ errorHandler:
             ErrorTxt.Text = KVNF
         End Try
     End Sub
+    Private Sub CMS_Byte_Click(sender As Object, e As EventArgs) Handles CMS_Byte0.Click, CMS_Byte1.Click, CMS_Byte2.Click, CMS_Byte3.Click, CMS_Byte4.Click, CMS_Byte5.Click, CMS_Byte6.Click, CMS_Byte7.Click, CMS_Byte8.Click, CMS_Byte9.Click, CMS_Byte10.Click, CMS_Byte11.Click, CMS_Byte12.Click, CMS_Byte13.Click, CMS_Byte14.Click, CMS_Byte15.Click, CMS_Byte16.Click, CMS_Byte17.Click, CMS_Byte18.Click
+        ' SendMode83Frame shows each sent byte in decimal; a click turns it to hexadecimal and the
+        ' next click back, as HexDecForm does. Tag keeps the hexadecimal text this click showed.
+        Dim Label As ToolStripStatusLabel = sender
+        If Label.Tag IsNot Nothing AndAlso Label.Text = Label.Tag Then
+            Label.Text = Convert.ToInt32(Label.Text, 16)
+            Label.Tag = Nothing
+        ElseIf IsNumeric(Label.Text) Then
+            Label.Text = Hex(Label.Text)
+            Label.Tag = Label.Text
+        End If
+    End Sub
+
+    Private Sub ListBox1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ListBox1.SelectedIndexChanged
+        ' ListBox1 logs each frame sent; the chosen entry shows in the status line.
+        ErrorTxt.Text = ListBox1.SelectedItem
+    End Sub
+
     ''' <summary>
     ''' This builds the same 83 frame as SendMode83Frame, but sends ComScale.Text as is without
     ''' advancing the scale. It updates no byte display, chart or flags.

@@ -187,6 +187,47 @@ Partial Public Class Form1
         serialPort2txt.Text = Format(NumericUpDown5.Value, "000.00")
     End Sub
 
+    Private Sub ToolStripButton5_Click(sender As Object, e As EventArgs) Handles ToolStripButton5.Click
+        ' The hidden engineering view of the Min, Max and Multpile values, one label a scale.
+        HexDecForm.Show()
+    End Sub
+
+    ''' <summary>
+    ''' Shows one value a scale in HexDecForm's labels Prefix1 to Prefix17 (MinH, MaxH, Mult).
+    ''' </summary>
+    Sub Show_HexDec(ByVal Prefix As String, ByVal Values() As String)
+        If Values Is Nothing Then Exit Sub
+        For i = 0 To Math.Min(16, UBound(Values))
+            HexDecForm.Controls.Find(Prefix & (i + 1), True)(0).Text = Values(i)
+        Next
+    End Sub
+
+    Private Sub Timer_Min_Tick(sender As Object, e As EventArgs) Handles Timer_Min.Tick
+        Show_HexDec("MinH", ReceivedDataMin)
+    End Sub
+
+    Private Sub Timer_Max_Tick(sender As Object, e As EventArgs) Handles Timer_Max.Tick
+        Show_HexDec("MaxH", ReceivedDataMax)
+    End Sub
+
+    Private Sub Timer_Mult_Tick(sender As Object, e As EventArgs) Handles Timer_Mult.Tick
+        Show_HexDec("Mult", ReceivedDataMultpile)
+    End Sub
+
+    Private Sub Timer_SIO_Tick(sender As Object, e As EventArgs) Handles Timer_SIO.Tick
+        ' HexDecForm has no labels for SIO, so there is nothing to show.
+        Timer_SIO.Enabled = False
+    End Sub
+
+    Private Sub Me_close_Tick(sender As Object, e As EventArgs) Handles Me_close.Tick
+        Me_close.Enabled = False
+        Me.Close()
+    End Sub
+
+    Private Sub ToolStripProgressBar1_Click(sender As Object, e As EventArgs) Handles ToolStripProgressBar1.Click
+        ToolStripProgressBar1.Value = 0
+    End Sub
+
     Private Sub ToolStripButton1_Click(sender As Object, e As EventArgs) Handles ToolStripButton1.Click
         ' The file holds one line of six fields split by "|": TextBox1, three list indexes, then
         ' BNKID1 and BNKID2, for example "OP1|2|0|3|A1|B2". The loader reads the fields by
