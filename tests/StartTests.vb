@@ -38,3 +38,29 @@ Public Class StartTests
         Assert.Equal("操作员", b.Ui(Function() b.Form.StatusLabel1.Text))
     End Sub
 End Class
+
+<Collection("Bench")>
+Public Class SessionTests
+    Private ReadOnly b As Bench
+
+    Public Sub New(ByVal bench As Bench)
+        b = bench
+        b.NewForm()
+    End Sub
+
+    <Fact>
+    Public Sub SessionSavedThenLoaded_RestoresOperatorModelAndMeter()
+        If IO.File.Exists("TAS.CFG") Then IO.File.Delete("TAS.CFG")
+        b.Ui(Sub()
+                 b.Form.TextBox1.Text = "OP7"
+                 b.Form.ComboBox1.SelectedIndex = 2
+                 CType(b.Member("MeterType"), ComboBox).SelectedIndex = 3
+             End Sub)
+        Assert.Equal("Save OK!!", b.AnswerMessageBox(Sub() b.Form.ToolStripButton1.PerformClick()))
+        b.NewForm()
+        b.Ui(Sub() b.Form.ToolStripButton2.PerformClick())
+        Assert.Equal("OP7", b.Ui(Function() b.Form.TextBox1.Text))
+        Assert.Equal(2, b.Ui(Function() b.Form.ComboBox1.SelectedIndex))
+        Assert.Equal("KTM-10", b.Ui(Function() CType(b.Member("MeterType"), ComboBox).Text))
+    End Sub
+End Class
