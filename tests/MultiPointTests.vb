@@ -51,6 +51,16 @@ Public Class MultiPointTests
     End Sub
 
     <Fact>
+    Public Sub Ktm1000Sample_AddsItsRowThroughTheTimers()
+        StartRun("KTM-1000")
+        Dim rows = b.Ui(Function() b.Form.DataGridView_ReceivedData.Rows.Count)
+        b.Send("fasten 12.34")
+        b.Until(Function() b.Form.DataGridView_ReceivedData.Rows.Count = rows + 1, "the KTM-1000 sample's row")
+        Assert.Equal("012.34 ", Slot("TMStorque1"))
+        Assert.Equal(12.34, b.Ui(Function() CDbl(b.Form.DataGridView_ReceivedData.Rows(rows - 1).Cells(2).Value)), 6)
+    End Sub
+
+    <Fact>
     Public Sub MissingMeterReading_ShowsMissingData()
         StartRun("KTM-10")
         b.Send("raw 5D 4E 83 08 00 0A 30 31 32 33 34 01 05")
