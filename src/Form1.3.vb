@@ -307,22 +307,24 @@ Partial Public Class Form1
         BNKID1.Text = Tool_ID_Text.Text.PadRight(20)
     End Sub
 
-    Private Sub ButtonX11_Click(sender As Object, e As EventArgs) Handles ButtonX11.Click
+    ''' <summary>
+    ''' Starts a count reset: the timer resends its request until Sp_Receiving's "REST" branch stops it.
+    ''' </summary>
+    Sub Start_Count_Reset(ByVal Status As String, ByVal Timer As System.Windows.Forms.Timer)
         Mode = "REST"
         CheckBox7.Checked = False
-        Tool.FastenStatus_Label.Text = FTC
+        Tool.FastenStatus_Label.Text = Status
         ButtonX11.Enabled = False
         ButtonX14.Enabled = False
-        CYC_ResetMaintCount_Timer.Enabled = True
+        Timer.Enabled = True
+    End Sub
+
+    Private Sub ButtonX11_Click(sender As Object, e As EventArgs) Handles ButtonX11.Click
+        Start_Count_Reset(FTC, CYC_ResetMaintCount_Timer)
     End Sub
 
     Private Sub ButtonX14_Click(sender As Object, e As EventArgs) Handles ButtonX14.Click
-        Mode = "REST"
-        CheckBox7.Checked = False
-        Tool.FastenStatus_Label.Text = TCC
-        ButtonX11.Enabled = False
-        ButtonX14.Enabled = False
-        CYC_ResetTotalCount_Timer.Enabled = True
+        Start_Count_Reset(TCC, CYC_ResetTotalCount_Timer)
     End Sub
 
     Private Sub CYC_ResetMaintCount_Timer_Tick(sender As Object, e As EventArgs) Handles CYC_ResetMaintCount_Timer.Tick
