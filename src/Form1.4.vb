@@ -339,7 +339,7 @@ Partial Public Class Form1
                         CYC_Static_Timer.Enabled = False
                         Cal_Msg_Err_Timer.Enabled = False
 
-                        ProgressBarX3.Value = 50
+                        ProgressBarX4.Value = 50
                         Label40.Text = smec
                     ElseIf data(0) = &H5D And data(1) = &H4E And data(2) = &H80 And data(4) = &HFB And data(5) = &HFA Then
                         CYC_SAVE_Timer.Enabled = False

@@ -16,6 +16,7 @@ Public Class CalibrationTests
         Assert.True(b.Ui(Function() start.Enabled))
         b.Ui(Sub() CType(start, Windows.Forms.Button).PerformClick())
         b.Until(Function() status.Text = started, "the start ack")
+        Assert.Equal(50, b.Ui(Function() bar.Value))
         b.Send("fasten 12.34")
         b.Until(Function() bar.Value = 85 AndAlso save.Enabled, "ready to save")
         Assert.Equal("System ready to calibration Save", b.Ui(Function() status.Text))

@@ -54,6 +54,7 @@ Public Class SlopeTests
                  CType(b.Form.ButtonX12, Button).PerformClick()
              End Sub)
         b.Until(Function() tool.Label46.Text = "1234" AndAlso tool.Label47.Text = "56" AndAlso b.Form.ButtonX12.Enabled, "the write")
+        NoMore86FramesWithinTwoSeconds()
         b.Ui(Sub()
                  b.Form.CheckBoxX3.Checked = True
                  b.Form.NumericUpDown4.Value = 0
@@ -65,5 +66,15 @@ Public Class SlopeTests
         Assert.Equal(1234D, b.Ui(Function() b.Form.NumericUpDown4.Value))
         Assert.Equal("56", b.Ui(Function() CType(b.Member("TextBox11"), TextBox).Text))
         Assert.False(b.Ui(Function() b.Form.CheckBoxX6.Checked))
+        NoMore86FramesWithinTwoSeconds()
+    End Sub
+
+    ''' <summary>One exchange: once the 86 reply and the save are in, no further 86 frame goes out.</summary>
+    Private Sub NoMore86FramesWithinTwoSeconds()
+        Dim sent86 = Function() b.Ui(Function() Global.TAS_NE.My.MyProject.Forms.COM.RichTextBox2.Lines.Count(Function(l) l.StartsWith("5D 4E 86 ")))
+        Threading.Thread.Sleep(300)
+        Dim before = sent86()
+        Threading.Thread.Sleep(2000)
+        Assert.Equal(before, sent86())
     End Sub
 End Class

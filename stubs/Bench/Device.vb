@@ -133,9 +133,10 @@ Module Device
         Select Case f(2)
             Case &H80
                 ' Bytes 4-5 of the ack repeat bytes 5-6 of the command (FC 00 start, FB FA save,
-                ' FB 00 leave), bytes 6-9 its mode, scale, direction and step.
+                ' FB 00 leave). Only a start ack carries bytes 6-9, its mode, scale, direction and
+                ' step: the program reads the mode from start acks alone.
                 Dim ack = NewFrame(&H80, 8, 13)
-                Array.Copy(f, 5, ack, 4, 6)
+                Array.Copy(f, 5, ack, 4, If(f(5) = &HFC, 6, 2))
                 Seal(ack)
                 If f(5) = &HFC Then
                     Mode = f(7)
