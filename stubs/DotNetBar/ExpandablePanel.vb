@@ -87,6 +87,10 @@ Namespace DevComponents.DotNetBar
                 End If
                 If _hideControlsWhenCollapsed Then SetChildrenVisible(value)
                 PerformLayout()
+                ' A docked panel keeps its old edge until its parent lays its docked children out again.
+                ' Mono's Form.OnLayout skips that when an AutoSize form keeps its size, so the parent's
+                ' layout engine is run here directly.
+                If Parent IsNot Nothing Then Parent.LayoutEngine.Layout(Parent, New LayoutEventArgs(Me, "Bounds"))
                 Invalidate()
             End Set
         End Property
