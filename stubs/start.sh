@@ -17,6 +17,9 @@ socat pty,raw,echo=0,link=/dev/ttyUSB0 pty,raw,echo=0,link=/tmp/tas-bench-ctl & 
 socat pty,raw,echo=0,link=/dev/ttyUSB1 pty,raw,echo=0,link=/tmp/tas-bench-meter & pids+=($!)
 for _ in $(seq 50); do [ -e /tmp/tas-bench-ctl ] && [ -e /tmp/tas-bench-meter ] && break; sleep 0.1; done
 bin=$root/stubs/Host/bin/Debug/net48
-(cd "$bin" && SERIAL_READ_NOWAIT=1 exec xvfb-run -n 99 -s "-screen 0 1600x1000x24 -ac" mono TASNE.Host.exe) & pids+=($!)
+# Xvfb and the program are started (and so stopped) one by one: xvfb-run, once killed, leaves both running.
+Xvfb :99 -screen 0 1600x1300x24 -ac -nolisten tcp & pids+=($!)
+for _ in $(seq 50); do [ -e /tmp/.X11-unix/X99 ] && break; sleep 0.1; done
+(cd "$bin" && DISPLAY=:99 SERIAL_READ_NOWAIT=1 exec mono TASNE.Host.exe) & pids+=($!)
 echo "program started on display :99 (screenshot: DISPLAY=:99 import -window root shot.png)"
 mono stubs/Bench/bin/Debug/net48/Bench.exe /tmp/tas-bench-ctl /tmp/tas-bench-meter "${1:-KTM-1000}"

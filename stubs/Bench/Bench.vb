@@ -92,7 +92,8 @@ Module Program
             Case "status"
                 Log(Device.StatusText())
             Case "quit"
-                Environment.Exit(0)
+                ' Mono's Environment.Exit never returns while the port threads poll; end outright.
+                Diagnostics.Process.GetCurrentProcess().Kill()
             Case Else
                 Log("commands: fasten <torque>, meter <model>, silent on|off, raw <hex bytes>, " &
                     "meterline <text>, status, quit")
