@@ -29,10 +29,10 @@ Public Class EDIT
 
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button_Save.Click
 
-        If File.Exists(Application.StartupPath() + "\Model.CFG") Then
-            Dim lFi As New System.IO.FileInfo(Application.StartupPath() + "\Model.CFG")
+        If File.Exists(".\Model.CFG") Then
+            Dim lFi As New System.IO.FileInfo(".\Model.CFG")
             lFi.Delete()
-            Dim sw As New System.IO.StreamWriter(Application.StartupPath() + "\Model.CFG", True)
+            Dim sw As New System.IO.StreamWriter(".\Model.CFG", True)
             sw.Dispose()
             sw.Close()
         End If
@@ -47,7 +47,7 @@ Public Class EDIT
             ' entries.
             For j = 0 To DataGridView_ReceivedData.Rows.Count - 2
                 For k = 0 To DataGridView_ReceivedData.Columns.Count - 1
-                    If Not TypeOf DataGridView_ReceivedData.CurrentRow.Cells(k).Value Is DBNull Then
+                    If Not TypeOf DataGridView_ReceivedData.Rows(j).Cells(k).Value Is DBNull Then
                         para = DataGridView_ReceivedData.Item(k, j).Value
                     Else : para = ""
                     End If

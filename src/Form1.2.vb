@@ -169,9 +169,9 @@ errorHandler:
         Next
 
         ''''' Change Max Torque Value to Unit
-        ''''' Unit 0=cN.m 1=kgf.cm 2=lbf-in 3=Nm
+        ''''' Unit 0=N-m 1=Kgf-cm 2=Lb-in 3=Kgf-m, as Unit_ComboBox lists them
 
-        If Unit_ComboBox.SelectedIndex = 0 Then   ' 0 =cN.m 
+        If Unit_ComboBox.SelectedIndex = 0 Then   ' 0 =N-m 
             ' The factor of 1 for index 1 means MaxTorque holds hundredths of that unit. Example
             ' with 4500: index 0 gives "4.41", index 1 "45.00", index 2 "39.06", index 3 "0.45".
             ' With no unit selected, the previous text stays.
@@ -180,17 +180,17 @@ errorHandler:
             MaxTorque_Unit = Format((MaxTorque * 1) / 100, "0.00")
         ElseIf Unit_ComboBox.SelectedIndex = 2 Then  '  2 =lbf-in 
             MaxTorque_Unit = Format(MaxTorque * (0.86805) / 100, "0.00")
-        ElseIf Unit_ComboBox.SelectedIndex = 3 Then   ' 3=Nm
+        ElseIf Unit_ComboBox.SelectedIndex = 3 Then   ' 3=Kgf-m
             MaxTorque_Unit = Format(MaxTorque * (0.01) / 100, "0.00")
         End If
 
-        If Unit_ComboBox.SelectedIndex = 0 Then   ' 0 =cN.m 
+        If Unit_ComboBox.SelectedIndex = 0 Then   ' 0 =N-m 
             MinTorque_Unit = Format(MinTorque * (0.0980392156) / 100, "0.00")
         ElseIf Unit_ComboBox.SelectedIndex = 1 Then   ' 1=kgf.cm 
             MinTorque_Unit = Format((MinTorque * 1) / 100, "0.00")
         ElseIf Unit_ComboBox.SelectedIndex = 2 Then  '  2 =lbf-in 
             MinTorque_Unit = Format(MinTorque * (0.86805) / 100, "0.00")
-        ElseIf Unit_ComboBox.SelectedIndex = 3 Then   ' 3=Nm
+        ElseIf Unit_ComboBox.SelectedIndex = 3 Then   ' 3=Kgf-m
             MinTorque_Unit = Format(MinTorque * (0.01) / 100, "0.00")
         End If
         Label_Q.Text = MinTorque_Unit & "/" & MaxTorque_Unit & " " & Unit_ComboBox.Text

@@ -23,7 +23,7 @@ Partial Public Class Form1
     ''' its byte width or the conversion throws.
     ''' </summary>
     Sub SendRecordPacket(ByVal RW, Optional ByVal reset = 0)
-        Dim ID As Byte() = System.Text.Encoding.ASCII.GetBytes(BNKID1.Text)
+        Dim ID As Byte() = System.Text.Encoding.ASCII.GetBytes(BNKID1.Text.PadRight(20))
         Dim currentTime = Date.Now
         Dim now_year As Byte() = BitConverter.GetBytes(CType(Now.Year.ToString, UInt16))
         Dim now_month As Byte() = BitConverter.GetBytes(CType(Now.Month.ToString, UInt16))
@@ -47,8 +47,8 @@ Partial Public Class Form1
         datas(3) = &H2B
         datas(4) = &H2B
         datas(5) = RW
-        ' BNKID1.Text must hold at least 20 ASCII characters or these indexes throw, and this
-        ' method has no Try; characters past the twentieth are not sent.
+        ' A shorter BNKID1.Text is padded with spaces to 20 characters; characters past the
+        ' twentieth are not sent.
         datas(6) = ID(0)
         datas(7) = ID(1)
         datas(8) = ID(2)
@@ -422,7 +422,7 @@ Partial Public Class Form1
         Try
             Dim DataRow As String() = New String(5) {}
             DataGridView_ReceivedData.Rows(0).Cells(1).Value = "Sample Expanded Cailbration Report"
-            DataGridView_ReceivedData.Rows(1).Cells(1).Value = "Calibration on :" : DataGridView_ReceivedData.Rows(1).Cells(2).Value = Format((Now), "yyyy/MM/dd-hh:mm:ss").ToString
+            DataGridView_ReceivedData.Rows(1).Cells(1).Value = "Calibration on :" : DataGridView_ReceivedData.Rows(1).Cells(2).Value = Format((Now), "yyyy/MM/dd-HH:mm:ss").ToString
             DataGridView_ReceivedData.Rows(2).Cells(1).Value = "S/N:" : DataGridView_ReceivedData.Rows(2).Cells(2).Value = BNKID1.Text + BNKID2.Text
             DataGridView_ReceivedData.Rows(3).Cells(1).Value = "Screwdriver(Model):" : DataGridView_ReceivedData.Rows(3).Cells(2).Value = ComboBox1.Text
             DataGridView_ReceivedData.Rows(4).Cells(1).Value = "Torque Meter Model:" : DataGridView_ReceivedData.Rows(4).Cells(2).Value = MeterType.Text

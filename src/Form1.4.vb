@@ -479,7 +479,7 @@ Partial Public Class Form1
                         End If
 
 
-                        If TextBox6.Text <> "" And Get_Slope = False And Slope_Calibration_Step = 1 Or Slope_Calibration_Step = 2 Then
+                        If TextBox6.Text <> "" And Get_Slope = False And (Slope_Calibration_Step = 1 Or Slope_Calibration_Step = 2) Then
 
                             Get_Slope = True
 
@@ -489,7 +489,7 @@ Partial Public Class Form1
                             StepItem2.Value = 75
                             ProgressBarX2.Value = 75
 
-                        ElseIf TextBox6.Text = "" And Get_Slope = False And Slope_Calibration_Step = 1 Or Slope_Calibration_Step = 2 Then
+                        ElseIf TextBox6.Text = "" And Get_Slope = False And (Slope_Calibration_Step = 1 Or Slope_Calibration_Step = 2) Then
 
                             StepItem2.Value = 65
                             ProgressBarX2.Value = 65
@@ -572,12 +572,10 @@ Partial Public Class Form1
                         STARTbutton.Enabled = True
                         Cal_Stauts = "End"
 
-                    ElseIf data(0) = &H5D And data(1) = &H4E And data(2) = &H84 And data(4) = 0 Then
+                    ElseIf data(0) = &H5D And data(1) = &H4E And data(2) = &H84 And data(4) = 0 And data.Length > 24 Then
 
-                        ' This buffer has 21 bytes, and only 0 to 18 are filled from frame bytes 5
-                        ' to 24. Frame byte 21 is skipped, and the last two buffer bytes stay zero
-                        ' and decode as null characters.
-                        Dim data_storage(20) As Byte
+                        ' The 20 ID bytes are frame bytes 5 to 24.
+                        Dim data_storage(19) As Byte
                         data_storage(0) = data(5)
                         data_storage(1) = data(6)
                         data_storage(2) = data(7)
@@ -594,9 +592,10 @@ Partial Public Class Form1
                         data_storage(13) = data(18)
                         data_storage(14) = data(19)
                         data_storage(15) = data(20)
-                        data_storage(16) = data(22)
-                        data_storage(17) = data(23)
-                        data_storage(18) = data(24)
+                        data_storage(16) = data(21)
+                        data_storage(17) = data(22)
+                        data_storage(18) = data(23)
+                        data_storage(19) = data(24)
 
                         BNKID1.Text = System.Text.Encoding.Default.GetString(data_storage)
 
@@ -691,12 +690,11 @@ Partial Public Class Form1
                         If strIncoming2.Contains("+") Then
                             strIncoming2 = Replace(strIncoming2, "+", "")
                             ' Val keeps the leading number of the first ten characters and gives 0
-                            ' when there is none. CSng below throws on non-numeric text, and the
-                            ' Catch then lists the message in ListBox2.
+                            ' when there is none.
                             serialPort2txt.Text = Val(Microsoft.VisualBasic.Mid(strIncoming2, 1, 10))
                             ' This gives three integer digits and two decimals, so 12.5 becomes
-                            ' "012.50".
-                            strIncoming2 = Format(CSng(strIncoming2.Replace(" ", "")), "000.00")
+                            ' "012.50"; Val stops at the unit text.
+                            strIncoming2 = Format(Val(strIncoming2.Replace(" ", "")), "000.00")
 
                         End If
 
@@ -815,11 +813,12 @@ Partial Public Class Form1
 
             values(2) = YyValue
 
-            values(3) = ComScale.Text
+            ' The scale of the running set: ComScale has already moved on after its last sample.
+            values(3) = scalebox.Text
 
-            ' The last column is the first three characters of the plain difference plus "%". For
-            ' example, 12.5 and 12 give "0.5%", and 10 and 12 give "-2%".
-            values(4) = Mid(XxValue - YyValue, 1, 3) & "%"
+            ' The last column is the tool's error against the meter in percent. For example, 12.5
+            ' and 12 give "4.17%", and 10 and 12 give "-16.67%".
+            values(4) = Format((XxValue - YyValue) / YyValue * 100, "0.00") & "%"
 
             DataGridView_ReceivedData.Rows.Add(values)
 

@@ -715,7 +715,7 @@ Partial Public Class Form1
 
         ' The timestamp goes to the second. A second export within the same second overwrites the
         ' first, because the writer does not append.
-        TmpExcelFileName = ExportName & Format(Now, "yyyy_MM_dd_hh_mm_ss")
+        TmpExcelFileName = ExportName & Format(Now, "yyyy_MM_dd_HH_mm_ss")
         ' The content is tab-separated text written under an .xls name.
         TmpExcelFileName = TmpExcelFileName + ".xls"
 

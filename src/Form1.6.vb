@@ -43,6 +43,11 @@ Partial Public Class Form1
                 TextBox5.Visible = False
                 StepItem3.Visible = False
                 Tab_Multiple.Visible = False
+                ButtonX5.Enabled = False
+                Label41.Visible = False
+                TotalCounts_NumericUpDown.Visible = False
+                Label48.Visible = False
+                MaintCounts_NumericUpDown.Visible = False
             Else
                 MsgBox("Password Error!")
             End If
@@ -236,16 +241,14 @@ Partial Public Class Form1
         Dim StrData As String = TextBox1.Text & "|" & ComboBox1.SelectedIndex & "|" & ComboBox2.SelectedIndex & "|" & MeterType.SelectedIndex & "|" & BNKID1.Text & "|" & BNKID2.Text '要寫入的內容
         ' The old file is deleted and recreated empty so that the append-mode write below leaves
         ' only the new line, not the earlier saves as well.
-        If System.IO.File.Exists(Application.StartupPath + "\TAS.CFG") Then
-            Dim fi As New IO.FileInfo(Application.StartupPath + "\TAS.CFG")
+        If System.IO.File.Exists(".\TAS.CFG") Then
+            Dim fi As New IO.FileInfo(".\TAS.CFG")
             fi.Delete()
-            Dim GG As New IO.StreamWriter(Application.StartupPath + "\TAS.CFG", True)
+            Dim GG As New IO.StreamWriter(".\TAS.CFG", True)
             GG.Close()
         End If
         Try
-            ' This relative path resolves against the current directory, while the delete above
-            ' uses the startup folder. The two name the same file only when the program is started
-            ' from its own folder.
+            ' The file lies in the current directory, where the loader reads it.
             My.Computer.FileSystem.WriteAllText(".\TAS.CFG", StrData, True, System.Text.Encoding.Default)
             MsgBox("Save OK!!")
         Catch ex As Exception
@@ -259,10 +262,13 @@ Partial Public Class Form1
     Private Sub ToolStripButton2_Click(sender As Object, e As EventArgs) Handles ToolStripButton2.Click
         Try
             Dim FILE_NAME As String = ".\TAS.CFG"
-            Dim objReader As New IO.StreamReader(FILE_NAME)
+            ' The saver writes the file in the ANSI code page (Encoding.Default), so it is read in it.
+            Dim objReader As New IO.StreamReader(FILE_NAME, System.Text.Encoding.Default)
 
             Dim k As String
             k = objReader.ReadLine()
+            objReader.Close()
+            objReader.Dispose()
             ' Fewer than six fields, a missing file, non-numeric text or an index outside a list's
             ' range throws here. The catch shows the message in ErrorTxt and leaves the controls
             ' already filled as they are.
@@ -276,8 +282,6 @@ Partial Public Class Form1
             MeterType.SelectedIndex = KK(3)
             BNKID1.Text = KK(4)
             BNKID2.Text = KK(5)
-            objReader.Close()
-            objReader.Dispose()
         Catch ex As Exception
             ErrorTxt.Text = ex.Message
         End Try

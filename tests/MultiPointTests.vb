@@ -31,6 +31,7 @@ Public Class MultiPointTests
 
     <Fact>
     Public Sub FiveSampleRun_FillsSlotsRowsAndChartAndEnds()
+        b.Ui(Sub() CType(b.Member("Tool_ID_Text"), TextBox).Text = "ABCDEFGHIJKLMNOPQRST")
         StartRun("KTM-10")
         Dim rows = b.Ui(Function() b.Form.DataGridView_ReceivedData.Rows.Count)
         For n = 1 To 4
@@ -40,11 +41,15 @@ Public Class MultiPointTests
             Assert.Equal((10 + n) & "." & n & n, Slot("TMStorque" & n))
         Next
         Assert.Equal("You Finlish single Alignment!", b.AnswerMessageBox(Sub() b.Send("fasten 15.55"), 20))
+        ' The record written at the end comes back in the 84 reply with the whole ID.
+        b.Until(Function() Global.TAS_NE.My.MyProject.Forms.COM.RichTextBox1.Text.Contains("5D 4E 84 2B 00 41 42 43"), "the record's reply")
+        Assert.Equal("ABCDEFGHIJKLMNOPQRST", b.Ui(Function() CType(b.Member("BNKID1"), TextBox).Text))
         Dim grid = b.Form.DataGridView_ReceivedData
         For n = 1 To 5
             Dim row = rows - 2 + n
             Assert.Equal(10 + n + n * 0.11, b.Ui(Function() CDbl(grid.Rows(row).Cells(2).Value)), 6)
             Assert.Equal(10 + n + n * 0.11, b.Ui(Function() CDbl(grid.Rows(row).Cells(1).Value)), 6)
+            Assert.Equal("10", b.Ui(Function() grid.Rows(row).Cells(3).Value))
         Next
         Assert.Equal(b.Ui(Function() grid.RowCount - 8), b.Ui(Function() b.Form.Chart1.Series(0).Points.Count))
         Assert.Equal(15.55, b.Ui(Function() b.Form.Chart1.Series(1).Points(rows + 3 - 8).YValues(0)), 6)
@@ -73,6 +78,22 @@ Public Class MultiPointTests
         b.OpenPorts("KTM-1000")
         b.Send("meterline KTM1000 012.34 kgf.cm")
         b.Until(Function() CType(b.Member("serialPort2txt"), TextBox).Text = "012.34 ", "the KTM-1000 value")
+    End Sub
+
+    <Fact>
+    Public Sub FutekLine_GivesItsValue()
+        b.OpenPorts("FUTEK-IHH500")
+        b.Send("meterline + 012.50 kgf.cm")
+        b.Until(Function() CType(b.Member("serialPort2txt"), TextBox).Text = "12.5", "the FUTEK value")
+        Assert.Equal("012.50", b.Ui(Function() b.Form.strIncoming2))
+        Assert.Equal(0, b.Ui(Function() CType(b.Member("ListBox2"), ListBox).Items.Count))
+    End Sub
+
+    <Fact>
+    Public Sub ShortRecordReply_IsShownInTheComWindow()
+        StartRun("KTM-10")
+        b.Send("raw 5D 4E 84 2B 00 41 42 43 44 45 46 47 48 49 4A")
+        b.Until(Function() Global.TAS_NE.My.MyProject.Forms.COM.RichTextBox1.Text.Contains("5D 4E 84 2B 00 41 42 43 44 45 46 47 48 49 4A"), "the short reply's line")
     End Sub
 
     <Fact>

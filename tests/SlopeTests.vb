@@ -31,8 +31,14 @@ Public Class SlopeTests
         Assert.True(b.Ui(Function() b.Form.NumericUpDown1.Enabled))
         b.Ui(Sub() CType(b.Form.ButtonX1, Button).PerformClick())
         b.Until(Function() b.Form.Button8.Enabled AndAlso b.Form.ProgressBarX2.Value = 100, "the sample sent")
+        ' The tool fastens again: its reading is offered once; once it is taken, later readings change nothing.
+        b.Send("fasten 12.40")
+        b.Until(Function() b.Form.ButtonX1.Enabled, "the next reading")
         b.Ui(Sub() CType(b.Form.Button8, Button).PerformClick())
         b.Until(Function() b.Form.Label12.Text = "Save Finished", "the save ack")
+        b.Send("fasten 12.50")
+        b.Until(Function() CType(b.Member("TextBox7"), TextBox).Text = "012.50", "a reading after the save")
+        Assert.Equal("Save Finished", b.Ui(Function() b.Form.Label12.Text))
     End Sub
 
     <Fact>

@@ -51,6 +51,9 @@ Public Class SessionTests
     <Fact>
     Public Sub SessionSavedThenLoaded_RestoresOperatorModelAndMeter()
         If IO.File.Exists("TAS.CFG") Then IO.File.Delete("TAS.CFG")
+        ' An earlier save is replaced by the next one.
+        b.Ui(Sub() b.Form.TextBox1.Text = "OP6")
+        Assert.Equal("Save OK!!", b.AnswerMessageBox(Sub() b.Form.ToolStripButton1.PerformClick()))
         b.Ui(Sub()
                  b.Form.TextBox1.Text = "OP7"
                  b.Form.ComboBox1.SelectedIndex = 2

@@ -57,6 +57,16 @@ Public Class ToolRecordTests
     End Sub
 
     <Fact>
+    Public Sub Write_AfterLoadingSessionWithShortId_SendsTheIdPadded()
+        Read()
+        ' ToolStripButton1's own example line: its ID field "A1" is shorter than the frame's 20.
+        IO.File.WriteAllText("TAS.CFG", "OP1|1|0|3|A1|B2")
+        b.Ui(Sub() b.Form.ToolStripButton2.PerformClick())
+        b.Ui(Sub() b.Form.ButtonX5.PerformClick())
+        b.Until(Function() b.BenchSaid("84 record write: ID ""A1                  """), "the write")
+    End Sub
+
+    <Fact>
     Public Sub Resets_ClearTheirCount()
         Read()
         b.Ui(Sub()

@@ -37,4 +37,22 @@ Public Class ViewTests
         b.Ui(Sub() b.Form.CMS_Byte2.PerformClick())
         Assert.Equal("131", b.Ui(Function() b.Form.CMS_Byte2.Text))
     End Sub
+
+    <Fact>
+    Public Sub HexDecView_TurnsHexLabelsToDecimalAndBack()
+        b.Ui(Sub()
+                 Global.TAS_NE.My.MyProject.Forms.HexDecForm = Nothing
+                 b.Form.ToolStripButton5.PerformClick()
+             End Sub)
+        Dim view = b.Ui(Function() Global.TAS_NE.My.MyProject.Forms.HexDecForm)
+        b.Ui(Sub()
+                 view.MinH1.Text = "80000000"
+                 view.MinH2.Text = "..."
+                 view.Mult17.Text = "1F"
+                 view.Button1.PerformClick()
+             End Sub)
+        Assert.Equal({"2147483648", "...", "31"}, b.Ui(Function() {view.MinH1.Text, view.MinH2.Text, view.Mult17.Text}))
+        b.Ui(Sub() view.Button1.PerformClick())
+        Assert.Equal({"80000000", "...", "1F"}, b.Ui(Function() {view.MinH1.Text, view.MinH2.Text, view.Mult17.Text}))
+    End Sub
 End Class

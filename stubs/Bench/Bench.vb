@@ -171,11 +171,6 @@ Module Program
                 Drop(buffer, 2, "unknown function")
                 Continue Do
             End If
-            ' The PC's SendMode81Response writes 6 of its 7 bytes and leaves out the checksum.
-            If buffer(2) = &H81 AndAlso buffer.Count >= 6 AndAlso
-                    ((buffer.Count = 6 AndAlso idle) OrElse (buffer.Count > 6 AndAlso buffer(6) = &H5D)) Then
-                size = 6
-            End If
             If buffer.Count < size Then
                 If idle Then Drop(buffer, buffer.Count, "incomplete")
                 Return
@@ -183,9 +178,7 @@ Module Program
             Dim frame = buffer.GetRange(0, size).ToArray()
             buffer.RemoveRange(0, size)
             Dim expected = Device.Checksum(frame)
-            If size = 6 Then
-                Log("PC>CTL  " & ToHex(frame) & "  " & Device.Describe(frame) & " (no checksum)")
-            ElseIf frame(size - 1) <> expected Then
+            If frame(size - 1) <> expected Then
                 Log($"PC>CTL  {ToHex(frame)}  bad checksum (expected {expected:X2}), ignored")
                 Continue Do
             Else
