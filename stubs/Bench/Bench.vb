@@ -29,8 +29,7 @@ Module Program
     ' The program reads whatever bytes are waiting as one frame, so writes on one port are kept
     ' at least this far apart.
     Private Const GapMs As Integer = 200
-    ' After this long without a byte, a short frame is taken as it is (the PC's 6-byte 81) or
-    ' dropped.
+    ' After this long without a byte, a short frame is dropped.
     Private Const IdleMs As Integer = 100
 
     Private ControllerPort As SerialPort
