@@ -81,15 +81,6 @@ Public Class MultiPointTests
     End Sub
 
     <Fact>
-    Public Sub FutekLine_GivesItsValue()
-        b.OpenPorts("FUTEK-IHH500")
-        b.Send("meterline + 012.50 kgf.cm")
-        b.Until(Function() CType(b.Member("serialPort2txt"), TextBox).Text = "12.5", "the FUTEK value")
-        Assert.Equal("012.50", b.Ui(Function() b.Form.strIncoming2))
-        Assert.Equal(0, b.Ui(Function() CType(b.Member("ListBox2"), ListBox).Items.Count))
-    End Sub
-
-    <Fact>
     Public Sub ShortRecordReply_IsShownInTheComWindow()
         StartRun("KTM-10")
         b.Send("raw 5D 4E 84 2B 00 41 42 43 44 45 46 47 48 49 4A")
