@@ -1,8 +1,8 @@
 ' The screwdriver controller's state and its side of the protocol, as the program defines it:
 ' the frames come from Cal_Start, Cal_End, Cal_Leave, SendMode81Response, SendMode82Response,
-' SendMode83Frame (Form1.2.vb), SendRecordPacket, SendCalibrationStatus, SendSlopeValue
-' (Form1.3.vb); the answers are shaped as Sp_Receiving reads them, and the meter lines as
-' Sp_Receiving2 cuts them per meter model (Form1.4.vb). Every frame, both ways, ends with the
+' SendMode83Frame (Form1.Calibration.vb), SendRecordPacket, SendCalibrationStatus, SendSlopeValue
+' (Form1.ToolRecord.vb); the answers are shaped as Sp_Receiving reads them, and the meter lines as
+' Sp_Receiving2 cuts them per meter model (Form1.Receiving.vb). Every frame, both ways, ends with the
 ' sum of the bytes from index 5 up to the last, mod 256.
 Option Strict On
 
