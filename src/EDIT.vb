@@ -4,21 +4,21 @@ Public Class EDIT
     ''' Clears the grid, then adds one row per line of Model.CFG. If the file is missing, the grid
     ''' stays empty.
     ''' </summary>
-    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button_Load.Click
+    Private Sub Button_Load_Click(sender As Object, e As EventArgs) Handles Button_Load.Click
 
         Dim param As String = ""
         Dim i As Integer = 0
         DataGridView_ReceivedData.Rows.Clear()
-        Dim str5 As String = ".\" + "Model.CFG"
-        If File.Exists(str5) Then
-            Dim objReader As StreamReader = New StreamReader(str5)
+        Dim filepath As String = ".\" + "Model.CFG"
+        If File.Exists(filepath) Then
+            Dim objReader As StreamReader = New StreamReader(filepath)
             Dim temp As String
             While objReader.Peek <> -1
                 temp = objReader.ReadLine()
                 ' Every "/" is stripped before splitting on "|", so no field can keep a slash.
                 temp = temp.Replace("/", "")
-                Dim E_Rate() As String = Split(temp, "|")
-                If (i > -1) Then DataGridView_ReceivedData.Rows.Add(E_Rate)
+                Dim Fields() As String = Split(temp, "|")
+                If (i > -1) Then DataGridView_ReceivedData.Rows.Add(Fields)
                 i += 1
             End While ' Close stream
             objReader.Close()
@@ -27,7 +27,7 @@ Public Class EDIT
 
     End Sub
 
-    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button_Save.Click
+    Private Sub Button_Save_Click(sender As Object, e As EventArgs) Handles Button_Save.Click
 
         If File.Exists(".\Model.CFG") Then
             Dim lFi As New System.IO.FileInfo(".\Model.CFG")

@@ -14,27 +14,27 @@ Partial Public Class Form1
         InitializeComponent()
     End Sub
 
-    Delegate Sub RecieveRefreshMethodDelegate(ByVal str As String)
-    Public RecieveRefresh As RecieveRefreshMethodDelegate = AddressOf RecieveRefreshMethod
-    Public RecieveRefresh2 As RecieveRefreshMethodDelegate = AddressOf RecieveRefreshMethod2
-    Public Sub RecieveRefreshMethod(ByVal str As String)
-        ShowRecieveData(str)
+    Delegate Sub ReceiveRefreshMethodDelegate(ByVal str As String)
+    Public ReceiveRefresh As ReceiveRefreshMethodDelegate = AddressOf ReceiveRefreshMethod
+    Public ReceiveRefresh2 As ReceiveRefreshMethodDelegate = AddressOf ReceiveRefreshMethod2
+    Public Sub ReceiveRefreshMethod(ByVal str As String)
+        ShowReceiveData(str)
     End Sub
-    Public Sub RecieveRefreshMethod2(ByVal str As String)
-        ShowRecieveData2(str)
+    Public Sub ReceiveRefreshMethod2(ByVal str As String)
+        ShowReceiveData2(str)
     End Sub
     ''' <summary>
     ''' Appending to Text rebuilds the whole box. Errors show a message box instead of propagating
     ''' to the caller.
     ''' </summary>
-    Private Sub ShowRecieveData(ByVal str As String)
+    Private Sub ShowReceiveData(ByVal str As String)
         On Error GoTo errorHandler     '設置錯誤跳出
         COM.RichTextBox1.Text &= str
         Exit Sub
 errorHandler:
         MsgBox("錯誤顯示！" & vbNewLine & ErrorToString())
     End Sub
-    Private Sub ShowRecieveData2(ByVal str As String)
+    Private Sub ShowReceiveData2(ByVal str As String)
         On Error GoTo errorHandler     '設置錯誤跳出
         COM.RichTextBox2.Text &= str
         Exit Sub
@@ -52,7 +52,7 @@ errorHandler:
                 all = all + String.Format("{0:X2} ", c)
             Next
             all &= vbNewLine
-            COM.RichTextBox2.Invoke(RecieveRefresh2, all)
+            COM.RichTextBox2.Invoke(ReceiveRefresh2, all)
         End If
     End Sub
     ''' <summary>
@@ -76,7 +76,7 @@ errorHandler:
     Dim Nullstr As String = "ID Can't be Null"
     Dim Count_Begin As Integer = 0
     Dim Count_Begin_Real As Integer = 0
-    Dim Count_Finlsih As Integer = 5
+    Dim Count_Finish As Integer = 5
     Dim SCALEA As Integer = 0
     Dim G_Hide As Boolean = False
     Dim L_count As Integer = 0
@@ -137,7 +137,7 @@ errorHandler:
     Dim TCC As String = "Total Counts Clearing"
 
 
-    Dim Directon As Integer = 0 'Positive = 0; Negative = 1
+    Dim Direction As Integer = 0 'Positive = 0; Negative = 1
     Dim Mode As String = "Intercept"
     Dim Mode_82_System(5) As Byte
     Dim FM_Slope As String = "0000"
@@ -206,7 +206,7 @@ errorHandler:
             CTDS_G.Enabled = True
             Label_Q.Text = MinTorque_Unit & "/" & MaxTorque_Unit & " " & Unit_ComboBox.Text
             Label_RPM.Text = Min_RPM & "/" & Max_RPM
-            Label_Pole.Text = Motor_Polo
+            Label_Pole.Text = Motor_Pole
             Label_Ratio.Text = Ratio
         ElseIf button2.BackColor = Color.Green Then
             button2.BackColor = Color.Red
@@ -285,8 +285,8 @@ errorHandler:
                 STARTbutton.BackColor = Color.Green
                 Sample_G.Enabled = True
                 STARTbutton.Text = "STOP"
-                Start_Flage = True
-                Cal_Stauts = "Start"
+                Start_Flag = True
+                Cal_Status = "Start"
                 one_sec.Enabled = True
                 If FullScale.Checked = True Then
                     CheckBox4.Checked = False
@@ -312,7 +312,7 @@ errorHandler:
                 ' STARTbutton is disabled on stop, and nothing in this method enables it again.
                 CYC_Leave_Timer.Enabled = True
                 STARTbutton.Enabled = False
-                Start_Flage = False
+                Start_Flag = False
                 ErrorTxt.Text = ""
                 ComScale.Enabled = True
                 SampleSize.Enabled = True
@@ -341,7 +341,7 @@ errorHandler:
         Cal_Start_Timer.Enabled = False
         CYC_ID_Timer.Enabled = False
         CYC_Intercept_Timer.Enabled = False
-        CYC_Slpoe_Timer.Enabled = False
+        CYC_Slope_Timer.Enabled = False
         CYC_Multiple_Timer.Enabled = False
         CYC_Dynamic_Timer.Enabled = False
         CYC_Static_Timer.Enabled = False
@@ -353,9 +353,9 @@ errorHandler:
         ErrorTxt.Text = DNR
     End Sub
 
-    Private Sub Button5_Click_1(sender As Object, e As EventArgs) Handles Button5.Click
+    Private Sub Button5_Click(sender As Object, e As EventArgs) Handles Button5.Click
         Mode = "Intercept"
-        Cal_Stauts = "Start"
+        Cal_Status = "Start"
         CYC_Intercept_Timer.Enabled = True
     End Sub
 
@@ -372,7 +372,7 @@ errorHandler:
 
     Private Sub ButtonX8_Click(sender As Object, e As EventArgs) Handles ButtonX8.Click
         Mode = "Dynamic"
-        Cal_Stauts = "Start"
+        Cal_Status = "Start"
         CYC_Dynamic_Timer.Enabled = True
     End Sub
 
@@ -389,7 +389,7 @@ errorHandler:
 
     Private Sub ButtonX10_Click(sender As Object, e As EventArgs) Handles ButtonX10.Click
         Mode = "Static"
-        Cal_Stauts = "Start"
+        Cal_Status = "Start"
         CYC_Static_Timer.Enabled = True
     End Sub
 
@@ -405,11 +405,11 @@ errorHandler:
     End Sub
 
     Private Sub RadioButton1_CheckedChanged(sender As Object, e As EventArgs) Handles RadioButton1.CheckedChanged
-        If RadioButton1.Checked Then Directon = 0
+        If RadioButton1.Checked Then Direction = 0
     End Sub
 
     Private Sub RadioButton2_CheckedChanged(sender As Object, e As EventArgs) Handles RadioButton2.CheckedChanged
-        If RadioButton2.Checked Then Directon = 1
+        If RadioButton2.Checked Then Direction = 1
     End Sub
 
     Private Sub StepItem1_Click(sender As Object, e As EventArgs) Handles StepItem1.Click
@@ -427,17 +427,17 @@ errorHandler:
     Private Sub Button6_Click(sender As Object, e As EventArgs) Handles Button6.Click
         ' Sp_Receiving takes the 82 readings into TextBox7/TextBox8 while Button6 has color table 7.
         Mode = "Slope"
-        Cal_Stauts = "Start"
+        Cal_Status = "Start"
         Slope_Calibration_Step = 1
         Get_Slope = False
         Slope_Sim = False
         Button6.ColorTable = CType(7, DevComponents.DotNetBar.eButtonColor)
-        CYC_Slpoe_Timer.Enabled = True
+        CYC_Slope_Timer.Enabled = True
     End Sub
 
-    Private Sub CYC_Slpoe_Timer_Tick(sender As Object, e As EventArgs) Handles CYC_Slpoe_Timer.Tick
+    Private Sub CYC_Slpoe_Timer_Tick(sender As Object, e As EventArgs) Handles CYC_Slope_Timer.Tick
         ' The calibration torque goes out as the scale; the controller's 82 frames carry it in byte 5.
-        Cal_Start_Cyc(CYC_Slpoe_Timer, 1, NumericUpDown2.Value)
+        Cal_Start_Cyc(CYC_Slope_Timer, 1, NumericUpDown2.Value)
     End Sub
 
     ''' <summary>
@@ -554,7 +554,7 @@ errorHandler:
         byteBuffer(6) = 0
         byteBuffer(7) = Mode                 'CTDS Mode signal
         byteBuffer(8) = ComScale                        'Scale
-        byteBuffer(9) = Directon       'Direction  'Positive --> Forward, Negative --> Reverse
+        byteBuffer(9) = Direction       'Direction  'Positive --> Forward, Negative --> Reverse
         byteBuffer(10) = Slope_Calibration_Step       'step
         ' CDec makes the sum Decimal from the first term on. Adding the Byte values alone would
         ' overflow past 255. The checksum covers bytes 5..10 only; header, direction, function
@@ -690,7 +690,7 @@ errorHandler:
             ByteBuffer(15) = Text_Byte(Index + 2)
             ' Count_Begin goes out as one byte; a value past 255 throws here.
             ByteBuffer(16) = Count_Begin
-            ByteBuffer(17) = Count_Finlsih
+            ByteBuffer(17) = Count_Finish
             value = CDec(ByteBuffer(5)) + ByteBuffer(6) + ByteBuffer(7) + ByteBuffer(8) + ByteBuffer(9) + ByteBuffer(10) + ByteBuffer(11) + ByteBuffer(12) + ByteBuffer(13) + ByteBuffer(14) + ByteBuffer(15) + ByteBuffer(16) + ByteBuffer(17)
             ByteBuffer(18) = (value Mod 256)
             SerialPort1.Write(ByteBuffer, 0, 19)
@@ -850,7 +850,7 @@ errorHandler:
             ByteBuffer(14) = Text_Byte(Index + 1)
             ByteBuffer(15) = Text_Byte(Index + 2)
             ByteBuffer(16) = Count_Begin
-            ByteBuffer(17) = Count_Finlsih
+            ByteBuffer(17) = Count_Finish
             value = CDec(ByteBuffer(5)) + ByteBuffer(6) + ByteBuffer(7) + ByteBuffer(8) + ByteBuffer(9) + ByteBuffer(10) + ByteBuffer(11) + ByteBuffer(12) + ByteBuffer(13) + ByteBuffer(14) + ByteBuffer(15) + ByteBuffer(16) + ByteBuffer(17)
             ByteBuffer(18) = (value Mod 256)
             SerialPort1.Write(ByteBuffer, 0, 19)

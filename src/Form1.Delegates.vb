@@ -13,7 +13,7 @@ Imports System.Math
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-    Private Delegate Sub CahngeTxt(ByVal txt As [String])
+    Private Delegate Sub ChangeTxt(ByVal txt As [String])
 
 
 End Class

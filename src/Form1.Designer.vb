@@ -321,7 +321,7 @@ Partial Class Form1
         Me.SuperTabControlPanel5 = New DevComponents.DotNetBar.SuperTabControlPanel()
         Me.SuperTabControlPanel6 = New DevComponents.DotNetBar.SuperTabControlPanel()
         Me.CYC_Intercept_Timer = New System.Windows.Forms.Timer(Me.components)
-        Me.CYC_Slpoe_Timer = New System.Windows.Forms.Timer(Me.components)
+        Me.CYC_Slope_Timer = New System.Windows.Forms.Timer(Me.components)
         Me.SerialPort1 = New System.IO.Ports.SerialPort(Me.components)
         Me.CYC_Multiple_Timer = New System.Windows.Forms.Timer(Me.components)
         Me.CYC_SAVE_Timer = New System.Windows.Forms.Timer(Me.components)
@@ -3651,9 +3651,9 @@ Partial Class Form1
         '
         Me.CYC_Intercept_Timer.Interval = 20
         '
-        'CYC_Slpoe_Timer
+        'CYC_Slope_Timer
         '
-        Me.CYC_Slpoe_Timer.Interval = 20
+        Me.CYC_Slope_Timer.Interval = 20
         '
         'CYC_Multiple_Timer
         '
@@ -4227,7 +4227,7 @@ Partial Class Form1
     Friend WithEvents SuperTabControlPanel5 As DevComponents.DotNetBar.SuperTabControlPanel
     Friend WithEvents SuperTabControlPanel6 As DevComponents.DotNetBar.SuperTabControlPanel
     Friend WithEvents CYC_Intercept_Timer As System.Windows.Forms.Timer
-    Friend WithEvents CYC_Slpoe_Timer As System.Windows.Forms.Timer
+    Friend WithEvents CYC_Slope_Timer As System.Windows.Forms.Timer
     Friend WithEvents SerialPort1 As System.IO.Ports.SerialPort
     Friend WithEvents CYC_Multiple_Timer As System.Windows.Forms.Timer
     Friend WithEvents CYC_SAVE_Timer As System.Windows.Forms.Timer

@@ -325,7 +325,7 @@ Partial Public Class Form1
 
             ' Only in Multiple mode, after start, and with the displayed scale matching the
             ' selected range.
-            If Start_Flage = True And Mode = "Multiple" Then
+            If Start_Flag = True And Mode = "Multiple" Then
                 If scalebox.Text = ComScale.Text Then
 
                     ' A reading goes only into the slot for the current sample index, and only
@@ -433,13 +433,13 @@ Partial Public Class Form1
     Private Sub one_sec_Tick(sender As Object, e As EventArgs) Handles one_sec.Tick
         ' The set counts as complete only when the last slot for the chosen sample size holds both
         ' readings, and neither reading flag is still set.
-        If CTDStorque5.Text <> "" And TMStorque5.Text <> "" And Count_Finlsih = 5 Then
+        If CTDStorque5.Text <> "" And TMStorque5.Text <> "" And Count_Finish = 5 Then
 
 
             If KTM_Flag = False And CTDS_Flag = False Then
                 ' With CheckBox2 ticked, completion waits until Button_Save_Flag is set.
                 If CheckBox2.Checked = False Or Button_Save_Flag = True Then
-                    Count_Finlsih = 5
+                    Count_Finish = 5
                     STARTbutton.BackColor = Color.Silver
                     Sample_G.Enabled = False
 
@@ -452,7 +452,7 @@ Partial Public Class Form1
                     If FullScale.Checked = False Then
 
                         one_sec.Stop()
-                        Cal_Stauts = "End"
+                        Cal_Status = "End"
                         StepItem3.Value = 100
 
                         MsgBox(yfsa)
@@ -476,7 +476,7 @@ Partial Public Class Form1
                     If FullScale.Checked = True And ComScale.SelectedIndex = ComScale.Items.Count - 1 And scalebox.Text = ComScale.Text Then
 
                         one_sec.Stop()
-                        Cal_Stauts = "End"
+                        Cal_Status = "End"
                         StepItem3.Value = 100
                         MsgBox(yffa)
                         StepItem1.Value = 0
@@ -503,13 +503,13 @@ Partial Public Class Form1
         End If
 
         ' Same completion handling as the 5-sample block, applied to a 10-sample set.
-        If CTDStorque10.Text <> "" And TMStorque10.Text <> "" And Count_Finlsih = 10 Then
+        If CTDStorque10.Text <> "" And TMStorque10.Text <> "" And Count_Finish = 10 Then
 
 
             If KTM_Flag = False And CTDS_Flag = False Then
                 If CheckBox2.Checked = False Or Button_Save_Flag = True Then
 
-                    Count_Finlsih = 10
+                    Count_Finish = 10
                     STARTbutton.BackColor = Color.Silver
                     Sample_G.Enabled = False
 
@@ -520,7 +520,7 @@ Partial Public Class Form1
                     If FullScale.Checked = False Then
 
                         one_sec.Stop()
-                        Cal_Stauts = "End"
+                        Cal_Status = "End"
                         StepItem3.Value = 100
 
                         MsgBox(yfsa)
@@ -541,7 +541,7 @@ Partial Public Class Form1
                     If FullScale.Checked = True And ComScale.SelectedIndex = ComScale.Items.Count - 1 And scalebox.Text = ComScale.Text Then
 
                         one_sec.Stop()
-                        Cal_Stauts = "End"
+                        Cal_Status = "End"
                         StepItem3.Value = 100
                         MsgBox(yffa)
                         StepItem1.Value = 0
@@ -598,10 +598,10 @@ Partial Public Class Form1
 
     End Sub
     Private Sub SampleSize_SelectedIndexChanged(sender As Object, e As EventArgs) Handles SampleSize.SelectedIndexChanged
-        ' With 5 samples, slots 6-10 are coloured red to show they are not used. Count_Finlsih
+        ' With 5 samples, slots 6-10 are coloured red to show they are not used. Count_Finish
         ' selects which completion block in one_sec_Tick applies.
         If SampleSize.SelectedIndex = 0 Then
-            Count_Finlsih = 5
+            Count_Finish = 5
 
             CTDStorque6.BackColor = Color.Red
             CTDStorque7.BackColor = Color.Red
@@ -617,7 +617,7 @@ Partial Public Class Form1
 
 
         ElseIf SampleSize.SelectedIndex = 1 Then
-            Count_Finlsih = 10
+            Count_Finish = 10
 
             CTDStorque6.BackColor = Color.Black
             CTDStorque7.BackColor = Color.Black
@@ -639,11 +639,11 @@ Partial Public Class Form1
             Exit Sub
         End If
 
-        ' Expects at least seven "|" fields: model, Motor_Polo, max RPM, min RPM, ratio, max
+        ' Expects at least seven "|" fields: model, Motor_Pole, max RPM, min RPM, ratio, max
         ' torque, min torque. Fewer fields, or a non-numeric value, throws here uncaught.
         Dim Information() As String = Split(ComboBox1.Text, "|")
         Model = Information(0)
-        Motor_Polo = Information(1)
+        Motor_Pole = Information(1)
         ' "0000" pads to at least four digits, e.g. 80 becomes "0080". Values of 10000 or more
         ' keep all their digits.
         Max_RPM = Format(CDbl(Information(2)), "0000")

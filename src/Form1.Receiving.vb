@@ -13,7 +13,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Parses a reply from the tool controller. Every frame starts with 5D 4E, and byte 2 selects
     ''' the message type. Which types are handled depends on Mode, and the calibration modes also
-    ''' require Cal_Stauts = "Start".
+    ''' require Cal_Status = "Start".
     ''' </summary>
     Private Sub Sp_Receiving(sender As Object, e As EventArgs)
 
@@ -113,16 +113,16 @@ Partial Public Class Form1
                         Cal_Msg_Err_Timer.Enabled = False
 
 
-                        Slpoe_HI = data(5)
-                        Slpoe_LO = data(6)
+                        Slope_HI = data(5)
+                        Slope_LO = data(6)
                         Intercept_HI = data(7)
                         Intercept_LO = data(8)
 
                         ' Two bytes form an unsigned value with the high byte first: HI 1 and LO
                         ' 44 give 300. Assigning a NumericUpDown a value outside its Minimum to
                         ' Maximum range throws ArgumentOutOfRangeException.
-                        NumericUpDown4.Value = (CDbl(Slpoe_HI) * 256 + CDbl(Slpoe_LO))
-                        Tool.Label46.Text = (CDbl(Slpoe_HI) * 256 + CDbl(Slpoe_LO))
+                        NumericUpDown4.Value = (CDbl(Slope_HI) * 256 + CDbl(Slope_LO))
+                        Tool.Label46.Text = (CDbl(Slope_HI) * 256 + CDbl(Slope_LO))
                         TextBox11.Text = (CDbl(Intercept_HI) * 256 + CDbl(Intercept_LO))
                         Tool.Label47.Text = (CDbl(Intercept_HI) * 256 + CDbl(Intercept_LO))
 
@@ -190,13 +190,13 @@ Partial Public Class Form1
 
                         Cal_Msg_Err_Timer.Enabled = False
 
-                        Slpoe_HI = data(5)
-                        Slpoe_LO = data(6)
+                        Slope_HI = data(5)
+                        Slope_LO = data(6)
                         Intercept_HI = data(7)
                         Intercept_LO = data(8)
 
-                        NumericUpDown4.Value = (CDbl(Slpoe_HI) * 256 + CDbl(Slpoe_LO))
-                        Tool.Label46.Text = (CDbl(Slpoe_HI) * 256 + CDbl(Slpoe_LO))
+                        NumericUpDown4.Value = (CDbl(Slope_HI) * 256 + CDbl(Slope_LO))
+                        Tool.Label46.Text = (CDbl(Slope_HI) * 256 + CDbl(Slope_LO))
                         TextBox11.Text = (CDbl(Intercept_HI) * 256 + CDbl(Intercept_LO))
                         Tool.Label47.Text = (CDbl(Intercept_HI) * 256 + CDbl(Intercept_LO))
 
@@ -207,7 +207,7 @@ Partial Public Class Form1
 
                 End If
 
-            ElseIf Mode = "Intercept" And Cal_Stauts = "Start" Then
+            ElseIf Mode = "Intercept" And Cal_Status = "Start" Then
 
                 If R_Len > 6 Then
 
@@ -221,9 +221,9 @@ Partial Public Class Form1
                         Label11.Text = imec
                     ElseIf data(0) = &H5D And data(1) = &H4E And data(2) = &H80 And data(4) = &HFB And data(5) = &HFA Then
                         CYC_SAVE_Timer.Enabled = False
-                        ' Setting Cal_Stauts to "End" closes this mode. The branch only runs while
+                        ' Setting Cal_Status to "End" closes this mode. The branch only runs while
                         ' it is "Start", so later frames are ignored until it is set back.
-                        Cal_Stauts = "End"
+                        Cal_Status = "End"
                         Label11.Text = SF
 
                     ElseIf data(0) = &H5D And data(1) = &H4E And data(2) = &H80 And data(4) = &HFB And data(5) = 0 Then
@@ -231,7 +231,7 @@ Partial Public Class Form1
                         CYC_Leave_Timer.Enabled = False
 
                         Button5.Enabled = True
-                        Cal_Stauts = "End"
+                        Cal_Status = "End"
                         Label11.Text = LCNS
 
                     ElseIf data(0) = &H5D And data(1) = &H4E And data(2) = &H81 Then
@@ -270,7 +270,7 @@ Partial Public Class Form1
 
                 End If
 
-            ElseIf Mode = "Dynamic" And Cal_Stauts = "Start" Then
+            ElseIf Mode = "Dynamic" And Cal_Status = "Start" Then
 
                 If R_Len > 6 Then
                     If data(0) = &H5D And data(1) = &H4E And data(2) = &H80 And data(4) = &HFC And data(6) = 3 Then
@@ -283,7 +283,7 @@ Partial Public Class Form1
                         Label39.Text = dmec
                     ElseIf data(0) = &H5D And data(1) = &H4E And data(2) = &H80 And data(4) = &HFB And data(5) = &HFA Then
                         CYC_SAVE_Timer.Enabled = False
-                        Cal_Stauts = "End"
+                        Cal_Status = "End"
                         Label39.Text = SF
 
                     ElseIf data(0) = &H5D And data(1) = &H4E And data(2) = &H80 And data(4) = &HFB And data(5) = 0 Then
@@ -291,7 +291,7 @@ Partial Public Class Form1
                         CYC_Leave_Timer.Enabled = False
 
                         ButtonX8.Enabled = True
-                        Cal_Stauts = "End"
+                        Cal_Status = "End"
                         Label39.Text = LCNS
 
                     ElseIf data(0) = &H5D And data(1) = &H4E And data(2) = &H85 Then
@@ -329,7 +329,7 @@ Partial Public Class Form1
 
                 End If
 
-            ElseIf Mode = "Static" And Cal_Stauts = "Start" Then
+            ElseIf Mode = "Static" And Cal_Status = "Start" Then
 
 
                 If R_Len > 6 Then
@@ -343,7 +343,7 @@ Partial Public Class Form1
                         Label40.Text = smec
                     ElseIf data(0) = &H5D And data(1) = &H4E And data(2) = &H80 And data(4) = &HFB And data(5) = &HFA Then
                         CYC_SAVE_Timer.Enabled = False
-                        Cal_Stauts = "End"
+                        Cal_Status = "End"
                         Label40.Text = SF
 
                     ElseIf data(0) = &H5D And data(1) = &H4E And data(2) = &H80 And data(4) = &HFB And data(5) = 0 Then
@@ -351,7 +351,7 @@ Partial Public Class Form1
                         CYC_Leave_Timer.Enabled = False
 
                         ButtonX10.Enabled = True
-                        Cal_Stauts = "End"
+                        Cal_Status = "End"
                         Label40.Text = LCNS
 
                     ElseIf data(0) = &H5D And data(1) = &H4E And data(2) = &H85 Then
@@ -384,21 +384,21 @@ Partial Public Class Form1
                     End If
                 End If
 
-            ElseIf Mode = "Slope" And Cal_Stauts = "Start" Then
+            ElseIf Mode = "Slope" And Cal_Status = "Start" Then
 
                 If R_Len > 6 Then
                     '開始接收斜率
 
                     If data(0) = &H5D And data(1) = &H4E And data(2) = &H80 And data(4) = &HFC And data(6) = 1 And data.Length > 9 Then
 
-                        CYC_Slpoe_Timer.Enabled = False
+                        CYC_Slope_Timer.Enabled = False
 
                         Cal_Msg_Err_Timer.Enabled = False
                         Label12.Text = wtts
                         StepItem2.Value = 40
                         ProgressBarX2.Value = 40
                     ElseIf data(0) = &H5D And data(1) = &H4E And data(2) = &H80 And data(4) = &HFB And data(5) = &HFA And data.Length > 9 Then
-                        ' Unlike the other modes, the save and leave replies here leave Cal_Stauts
+                        ' Unlike the other modes, the save and leave replies here leave Cal_Status
                         ' at "Start".
                         CYC_SAVE_Timer.Enabled = False
                         Label12.Text = SF
@@ -417,10 +417,10 @@ Partial Public Class Form1
                         ' equal byte 13. Bytes summing to 300, for example, need a byte 13 of 44.
                         ' On a mismatch the sub exits before any value is taken and before the hex
                         ' dump at the end, and Cal_Msg_Err_Timer keeps running.
-                        Dim Cal_t As Double = (CDec(data(5)) + CDec(data(6)) + CDec(data(7)) + CDec(data(8)) + CDec(data(9)) + CDec(data(10)) + CDec(data(11)) + CDec(data(12))) Mod 256
+                        Dim check_sum As Double = (CDec(data(5)) + CDec(data(6)) + CDec(data(7)) + CDec(data(8)) + CDec(data(9)) + CDec(data(10)) + CDec(data(11)) + CDec(data(12))) Mod 256
 
 
-                        If Cal_t <> CDec(data(13)) Then
+                        If check_sum <> CDec(data(13)) Then
 
                             Label12.ForeColor = Drawing.Color.Red
                             Label12.Text = "check error!!"
@@ -448,10 +448,10 @@ Partial Public Class Form1
                         Torque(3) = data(9)
                         Torque(4) = data(10)
 
-                        Slpoe_HI = data(11)
-                        Slpoe_LO = data(12)
+                        Slope_HI = data(11)
+                        Slope_LO = data(12)
 
-                        NumericUpDown3.Value = (CDbl(Slpoe_HI) * 256 + CDbl(Slpoe_LO))
+                        NumericUpDown3.Value = (CDbl(Slope_HI) * 256 + CDbl(Slope_LO))
 
                         Dim Torque_Final = System.Text.Encoding.ASCII.GetString(Torque)
 
@@ -540,7 +540,7 @@ Partial Public Class Form1
 
                         ' Count_Flag latches as well. The starting count comes from byte 11 of the
                         ' first 0x83 frame after start, and later frames leave it alone.
-                        If Start_Flage = True Then
+                        If Start_Flag = True Then
 
                             If Count_Flag = True Then
 
@@ -563,14 +563,14 @@ Partial Public Class Form1
 
                     ElseIf data(0) = &H5D And data(1) = &H4E And data(2) = &H80 And data(4) = &HFB And data(5) = &HFA Then
                         CYC_SAVE_Timer.Enabled = False
-                        Cal_Stauts = "End"
+                        Cal_Status = "End"
 
                     ElseIf data(0) = &H5D And data(1) = &H4E And data(2) = &H80 And data(4) = &HFB And data(5) = 0 Then
 
                         CYC_Leave_Timer.Enabled = False
 
                         STARTbutton.Enabled = True
-                        Cal_Stauts = "End"
+                        Cal_Status = "End"
 
                     ElseIf data(0) = &H5D And data(1) = &H4E And data(2) = &H84 And data(4) = 0 And data.Length > 24 Then
 
@@ -617,7 +617,7 @@ Partial Public Class Form1
             Next
             all &= vbNewLine
 
-            COM.RichTextBox1.Invoke(RecieveRefresh, all)
+            COM.RichTextBox1.Invoke(ReceiveRefresh, all)
 
         End If
 

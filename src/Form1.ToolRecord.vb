@@ -15,7 +15,7 @@ Partial Public Class Form1
     ''' These are Object and converted late-bound when packets are built, so non-numeric or
     ''' out-of-range values fail only at send time.
     ''' </summary>
-    Public Motor_Polo, Min_RPM, Max_RPM, Ratio As Object
+    Public Motor_Pole, Min_RPM, Max_RPM, Ratio As Object
 
     ''' <summary>
     ''' Builds and sends the 49-byte mode 0x84 record packet: 5-byte header, RW, 20-byte ID, date,
@@ -29,15 +29,15 @@ Partial Public Class Form1
         Dim now_month As Byte() = BitConverter.GetBytes(CType(Now.Month.ToString, UInt16))
         Dim now_day As Byte() = BitConverter.GetBytes(CType(Date.Today.Day.ToString, UInt16))  '維護日
         Dim datas As Byte() = New Byte(48) {}
-        Dim send_Polo As Double
+        Dim send_sum As Double
 
         Dim send_Max_RPM_Bytes As Byte() = BitConverter.GetBytes(CType(Max_RPM, UInt16))
         Dim send_Min_RPM_Bytes As Byte() = BitConverter.GetBytes(CType(Min_RPM, UInt16))
         ' The decimal point is stripped, so a ratio of "3.5" is sent as 35; the result must fit
         ' UInt16 or the conversion throws.
         Dim send_Ratio_Bytes As Byte() = BitConverter.GetBytes(CType(Ratio.Replace(".", ""), UInt16))
-        Dim send_Max_trque_Bytes As Byte() = BitConverter.GetBytes(CUShort(MaxTorque))
-        Dim send_Min_trque_Bytes As Byte() = BitConverter.GetBytes(CUShort(MinTorque))
+        Dim send_Max_torque_Bytes As Byte() = BitConverter.GetBytes(CUShort(MaxTorque))
+        Dim send_Min_torque_Bytes As Byte() = BitConverter.GetBytes(CUShort(MinTorque))
         Dim Totalcounts_bytes = BitConverter.GetBytes(Convert.ToInt32(TotalCounts_NumericUpDown.Value))
         Dim Maintcounts_bytes = BitConverter.GetBytes(Convert.ToInt32(MaintCounts_NumericUpDown.Value))
 
@@ -76,18 +76,18 @@ Partial Public Class Form1
         datas(28) = now_month(0)
         ' Month and day fit in the low byte, so only index 0 is sent.
         datas(29) = now_day(0)
-        ' Motor_Polo is an Object converted late-bound to one byte; values outside 0 to 255 throw.
-        datas(30) = Motor_Polo
+        ' Motor_Pole is an Object converted late-bound to one byte; values outside 0 to 255 throw.
+        datas(30) = Motor_Pole
         datas(31) = send_Max_RPM_Bytes(1)
         datas(32) = send_Max_RPM_Bytes(0)
         datas(33) = send_Min_RPM_Bytes(1)
         datas(34) = send_Min_RPM_Bytes(0)
         datas(35) = send_Ratio_Bytes(1)
         datas(36) = send_Ratio_Bytes(0)
-        datas(37) = send_Max_trque_Bytes(1)
-        datas(38) = send_Max_trque_Bytes(0)
-        datas(39) = send_Min_trque_Bytes(1)
-        datas(40) = send_Min_trque_Bytes(0)
+        datas(37) = send_Max_torque_Bytes(1)
+        datas(38) = send_Max_torque_Bytes(0)
+        datas(39) = send_Min_torque_Bytes(1)
+        datas(40) = send_Min_torque_Bytes(0)
 
         ' With RW of 0 the six counter bytes are zero instead of the form values.
         If RW = 0 Then
@@ -111,9 +111,9 @@ Partial Public Class Form1
         ' Bytes 5 to 47 are summed and header bytes 0 to 4 are left out. CDec on the first term
         ' makes the whole sum Decimal, since adding Byte values in VB stays Byte and overflows
         ' past 255.
-        send_Polo = CDec(datas(5)) + datas(6) + datas(7) + datas(8) + datas(9) + datas(10) + datas(11) + datas(12) + datas(13) + datas(14) + datas(15) + datas(16) + datas(17) + datas(18) + datas(19) + datas(20) + datas(21) + datas(22) + datas(23) + datas(24) + datas(25) + datas(26) + datas(27) + datas(28) + datas(29) + datas(30) + datas(31) + datas(32) + datas(33) + datas(34) + datas(35) + datas(36) + datas(37) + datas(38) + datas(39) + datas(40) + datas(41) + datas(42) + datas(43) + datas(44) + datas(45) + datas(46) + datas(47)
+        send_sum = CDec(datas(5)) + datas(6) + datas(7) + datas(8) + datas(9) + datas(10) + datas(11) + datas(12) + datas(13) + datas(14) + datas(15) + datas(16) + datas(17) + datas(18) + datas(19) + datas(20) + datas(21) + datas(22) + datas(23) + datas(24) + datas(25) + datas(26) + datas(27) + datas(28) + datas(29) + datas(30) + datas(31) + datas(32) + datas(33) + datas(34) + datas(35) + datas(36) + datas(37) + datas(38) + datas(39) + datas(40) + datas(41) + datas(42) + datas(43) + datas(44) + datas(45) + datas(46) + datas(47)
         ' Only the low byte of the sum is kept, e.g. a sum of 4,700 is sent as 4700 Mod 256 = 92.
-        datas(48) = (send_Polo Mod 256)
+        datas(48) = (send_sum Mod 256)
 
 
         SerialPort1.Write(datas, 0, 49)
@@ -166,21 +166,21 @@ Partial Public Class Form1
             Dim S_min_byte As Byte() = BitConverter.GetBytes(CType(S_min, UInt16))
             Dim S_min_typehex As Integer = CInt(Mid(S_min.ToString, 1, 2))
             Dim S_min_spechex As Integer = CInt(Mid(S_min.ToString, 3, 2))
-            Dim sendC8 As Byte() = New Byte(10) {}
-            sendC8(0) = &H5D
-            sendC8(1) = &H4E
-            sendC8(2) = &H86
-            sendC8(3) = &H5
-            sendC8(4) = &H5
-            sendC8(5) = RW
-            sendC8(6) = FM_Slope_byte(1)
-            sendC8(7) = FM_Slope_byte(0)
-            sendC8(8) = S_min_byte(1)
-            sendC8(9) = S_min_byte(0)
-            Dim sendC9 As Double = CDec(sendC8(5)) + sendC8(6) + sendC8(7) + sendC8(8) + sendC8(9)
-            sendC8(10) = sendC9 Mod 256
-            SerialPort1.Write(sendC8, 0, 11)
-            TxTCom(sendC8)
+            Dim datas As Byte() = New Byte(10) {}
+            datas(0) = &H5D
+            datas(1) = &H4E
+            datas(2) = &H86
+            datas(3) = &H5
+            datas(4) = &H5
+            datas(5) = RW
+            datas(6) = FM_Slope_byte(1)
+            datas(7) = FM_Slope_byte(0)
+            datas(8) = S_min_byte(1)
+            datas(9) = S_min_byte(0)
+            Dim send_sum As Double = CDec(datas(5)) + datas(6) + datas(7) + datas(8) + datas(9)
+            datas(10) = send_sum Mod 256
+            SerialPort1.Write(datas, 0, 11)
+            TxTCom(datas)
         Catch ex As Exception
             ErrorTxt.Text = ex.Message
         End Try
@@ -202,14 +202,14 @@ Partial Public Class Form1
             datas(6) = &HFA
             datas(7) = Mode
             datas(8) = &H0
-            ' Directon and Slope_Calibration_Step must each fit one byte or the conversion throws
+            ' Direction and Slope_Calibration_Step must each fit one byte or the conversion throws
             ' into the Catch.
-            datas(9) = Directon
+            datas(9) = Direction
             datas(10) = Slope_Calibration_Step
-            ' Sum of bytes 5 to 10 with the low byte kept; with Mode 1, Directon 0 and step 0 this
+            ' Sum of bytes 5 to 10 with the low byte kept; with Mode 1, Direction 0 and step 0 this
             ' is 251+250+1 = 502, sent as 246 (0xF6).
-            Dim send_tmp As Double = CDec(datas(5)) + datas(6) + datas(7) + datas(8) + datas(9) + datas(10)
-            datas(11) = send_tmp Mod 256
+            Dim send_sum As Double = CDec(datas(5)) + datas(6) + datas(7) + datas(8) + datas(9) + datas(10)
+            datas(11) = send_sum Mod 256
 
             SerialPort1.Write(datas, 0, 12)
             TxTCom(datas)
@@ -237,12 +237,12 @@ Partial Public Class Form1
             datas(6) = &H0
             datas(7) = Mode
             datas(8) = &H0
-            datas(9) = Directon
+            datas(9) = Direction
             datas(10) = 0
-            ' Same frame as Cal_End except bytes 6 and 10 are zero; with Mode 1 and Directon 0 the
+            ' Same frame as Cal_End except bytes 6 and 10 are zero; with Mode 1 and Direction 0 the
             ' checksum is 251+1 = 252 (0xFC).
-            Dim send_tmp As Double = CDec(datas(5)) + datas(6) + datas(7) + datas(8) + datas(9) + datas(10)
-            datas(11) = send_tmp Mod 256
+            Dim send_sum As Double = CDec(datas(5)) + datas(6) + datas(7) + datas(8) + datas(9) + datas(10)
+            datas(11) = send_sum Mod 256
             SerialPort1.Write(datas, 0, 12)
             TxTCom(datas)
             scalebox.Text = ""

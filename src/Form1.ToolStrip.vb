@@ -81,7 +81,7 @@ Partial Public Class Form1
     End Sub
 
 
-    Private Sub Button5_Click(sender As Object, e As EventArgs) Handles Backspace.Click
+    Private Sub Backspace_Click(sender As Object, e As EventArgs) Handles Backspace.Click
         ' Checks run from sample 10 down to 1 and stop at the first match. One click therefore
         ' clears only the highest sample whose meter value was entered without its CTDS value.
         ' Samples with both values, or with neither, are skipped, and if none match nothing
@@ -193,7 +193,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub ToolStripButton5_Click(sender As Object, e As EventArgs) Handles ToolStripButton5.Click
-        ' The hidden engineering view of the Min, Max and Multpile values, one label a scale.
+        ' The hidden engineering view of the Min, Max and Multiple values, one label a scale.
         HexDecForm.Show()
     End Sub
 
@@ -216,7 +216,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub Timer_Mult_Tick(sender As Object, e As EventArgs) Handles Timer_Mult.Tick
-        Show_HexDec("Mult", ReceivedDataMultpile)
+        Show_HexDec("Mult", ReceivedDataMultiple)
     End Sub
 
     Private Sub Timer_SIO_Tick(sender As Object, e As EventArgs) Handles Timer_SIO.Tick
@@ -244,8 +244,8 @@ Partial Public Class Form1
         If System.IO.File.Exists(".\TAS.CFG") Then
             Dim fi As New IO.FileInfo(".\TAS.CFG")
             fi.Delete()
-            Dim GG As New IO.StreamWriter(".\TAS.CFG", True)
-            GG.Close()
+            Dim sw As New IO.StreamWriter(".\TAS.CFG", True)
+            sw.Close()
         End If
         Try
             ' The file lies in the current directory, where the loader reads it.
@@ -265,23 +265,23 @@ Partial Public Class Form1
             ' The saver writes the file in the ANSI code page (Encoding.Default), so it is read in it.
             Dim objReader As New IO.StreamReader(FILE_NAME, System.Text.Encoding.Default)
 
-            Dim k As String
-            k = objReader.ReadLine()
+            Dim Line As String
+            Line = objReader.ReadLine()
             objReader.Close()
             objReader.Dispose()
             ' Fewer than six fields, a missing file, non-numeric text or an index outside a list's
             ' range throws here. The catch shows the message in ErrorTxt and leaves the controls
             ' already filled as they are.
-            Dim KK = Split(k, "|")
-            TextBox1.Text = KK(0)
+            Dim Fields = Split(Line, "|")
+            TextBox1.Text = Fields(0)
             ' The text converts to the index implicitly, and -1 clears the selection.
-            ComboBox1.SelectedIndex = KK(1)
-            ComboBox2.SelectedIndex = KK(2)
+            ComboBox1.SelectedIndex = Fields(1)
+            ComboBox2.SelectedIndex = Fields(2)
             ' Setting MeterType raises MeterType_SelectedIndexChanged, which overwrites the baud
             ' rate or stop bits for that model and may put a note in ErrorTxt.
-            MeterType.SelectedIndex = KK(3)
-            BNKID1.Text = KK(4)
-            BNKID2.Text = KK(5)
+            MeterType.SelectedIndex = Fields(3)
+            BNKID1.Text = Fields(4)
+            BNKID2.Text = Fields(5)
         Catch ex As Exception
             ErrorTxt.Text = ex.Message
         End Try
@@ -685,7 +685,7 @@ Partial Public Class Form1
     ''' One-shot: the frame is sent once and then the timer is switched off, so it must be
     ''' re-enabled for the next send.
     ''' </summary>
-    Private Sub Keep_Tick(sender As Object, e As EventArgs) Handles Keep1000.Tick
+    Private Sub Keep1000_Tick(sender As Object, e As EventArgs) Handles Keep1000.Tick
         SendMode83Frame()
         Keep1000.Enabled = False
     End Sub
@@ -718,7 +718,7 @@ Partial Public Class Form1
             Count_Begin_Real = 1
         End If
         scalebox.Text = ""
-        Start_Flage = False
+        Start_Flag = False
         DelayAllclean.Enabled = False
     End Sub
 

@@ -12,15 +12,15 @@ Partial Public Class Form1
     ''' </summary>
     Public indata As String
     ''' <summary>
-    ''' An As clause covers every name back to the previous As clause. So Start_Flage and Clean_flag
+    ''' An As clause covers every name back to the previous As clause. So Start_Flag and Clean_flag
     ''' are Boolean, and the three Count fields are Integer. With integer overflow checks on, as in
     ''' a default project, counting past 2,147,483,647 throws OverflowException instead of wrapping.
     ''' </summary>
-    Public Start_Flage As Boolean
+    Public Start_Flag As Boolean
     Public Clean_flag As Boolean
     Public Rxparser As String
     ''' <summary>
-    ''' Motor_Polo, Min_RPM, Max_RPM and Ratio have no As clause, so they are Object, not Integer.
+    ''' Motor_Pole, Min_RPM, Max_RPM and Ratio have no As clause, so they are Object, not Integer.
     ''' The As Integer ends at CMStoBNKMRL(). Arithmetic on these four is resolved at run time, and
     ''' while they are still Nothing they read as 0 in numeric use. The nine CMStoBNK arrays are
     ''' Nothing until they are sized with ReDim or assigned, so indexing them before that throws
@@ -57,12 +57,12 @@ Partial Public Class Form1
     ''' ascii() and the four ReceivedData arrays are Nothing until they are assigned, so .Length or
     ''' UBound on them throws before then.
     ''' </summary>
-    Public ascii() As Byte, Min, Max, Multpile, SIO As String, ReceivedDataMin(), ReceivedDataMax(), ReceivedDataMultpile(), ReceivedDataSIO() As String
+    Public ascii() As Byte, Min, Max, Multiple, SIO As String, ReceivedDataMin(), ReceivedDataMax(), ReceivedDataMultiple(), ReceivedDataSIO() As String
     Public strIncoming As String
     Public Model As String
-    Public Cal_Stauts As String
-    Public ByteReceice() As Byte
-    Public Mode_82_100, Mode_82_10, Mode_82_1, Mode_82_01, Mode_82_001, Slpoe_HI, Slpoe_LO, Intercept_HI, Intercept_LO As String
+    Public Cal_Status As String
+    Public ByteReceive() As Byte
+    Public Mode_82_100, Mode_82_10, Mode_82_1, Mode_82_01, Mode_82_001, Slope_HI, Slope_LO, Intercept_HI, Intercept_LO As String
 
     'Required by the Windows Form Designer
 
