@@ -11,20 +11,12 @@ Partial Public Class Form1
     ''' .Length or .Substring throws NullReferenceException until a string is assigned.
     ''' </summary>
     Public indata As String
-    ''' <summary>
-    ''' An As clause covers every name back to the previous As clause. So Start_Flag and Clean_flag
-    ''' are Boolean, and the three Count fields are Integer. With integer overflow checks on, as in
-    ''' a default project, counting past 2,147,483,647 throws OverflowException instead of wrapping.
-    ''' </summary>
     Public Start_Flag As Boolean
     Public Clean_flag As Boolean
     Public Rxparser As String
     ''' <summary>
-    ''' Motor_Pole, Min_RPM, Max_RPM and Ratio have no As clause, so they are Object, not Integer.
-    ''' The As Integer ends at CMStoBNKMRL(). Arithmetic on these four is resolved at run time, and
-    ''' while they are still Nothing they read as 0 in numeric use. The nine CMStoBNK arrays are
-    ''' Nothing until they are sized with ReDim or assigned, so indexing them before that throws
-    ''' NullReferenceException.
+    ''' The nine CMStoBNK arrays are Nothing until they are sized with ReDim or assigned, so
+    ''' indexing them before that throws NullReferenceException.
     ''' </summary>
     Public CMStoBNKYEARH() As Integer
     Public CMStoBNKYEARL() As Integer
@@ -47,10 +39,6 @@ Partial Public Class Form1
     Public TorqueRxString As String
     Public TorqueRxString2 As String
     Public strIncoming2 As String
-    ''' <summary>
-    ''' Count_Flag has no As clause, so it is Object, not Boolean. It starts as Nothing, which a
-    ''' test such as If Count_Flag Then treats as False.
-    ''' </summary>
     Public ID1 As String
     Public ID2 As String
     ''' <summary>

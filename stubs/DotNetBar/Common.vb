@@ -8,7 +8,7 @@ Imports System.Drawing
 
 Namespace DevComponents.DotNetBar
 
-    ''' <summary>Predefined button colours. The values are explicit because the program casts integers (3, 7) to this type.</summary>
+    ''' <summary>Predefined button colours. The program also casts the integers 3 and 7 to this type.</summary>
     Public Enum eButtonColor
         OrangeWithBackground
         MagentaWithBackground
