@@ -6,10 +6,8 @@ Public Class EDIT
     ''' </summary>
     Private Sub Button_Load_Click(sender As Object, e As EventArgs) Handles Button_Load.Click
 
-        Dim param As String = ""
-        Dim i As Integer = 0
         DataGridView_ReceivedData.Rows.Clear()
-        Dim filepath As String = ".\" + "Model.CFG"
+        Dim filepath As String = ".\Model.CFG"
         If File.Exists(filepath) Then
             Dim objReader As StreamReader = New StreamReader(filepath)
             Dim temp As String
@@ -18,8 +16,7 @@ Public Class EDIT
                 ' Every "/" is stripped before splitting on "|", so no field can keep a slash.
                 temp = temp.Replace("/", "")
                 Dim Fields() As String = Split(temp, "|")
-                If (i > -1) Then DataGridView_ReceivedData.Rows.Add(Fields)
-                i += 1
+                DataGridView_ReceivedData.Rows.Add(Fields)
             End While ' Close stream
             objReader.Close()
         End If
@@ -64,7 +61,7 @@ Public Class EDIT
                 param = ""
             Next
         Catch ex As Exception
-            MessageBox.Show(ex.Message.ToString)
+            MessageBox.Show(ex.Message)
         End Try
 
 

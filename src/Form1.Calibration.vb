@@ -177,7 +177,7 @@ errorHandler:
             ' With no unit selected, the previous text stays.
             MaxTorque_Unit = Format(MaxTorque * (0.0980392156) / 100, "0.00")
         ElseIf Unit_ComboBox.SelectedIndex = 1 Then   ' 1=kgf.cm 
-            MaxTorque_Unit = Format((MaxTorque * 1) / 100, "0.00")
+            MaxTorque_Unit = Format(MaxTorque / 100, "0.00")
         ElseIf Unit_ComboBox.SelectedIndex = 2 Then  '  2 =lbf-in 
             MaxTorque_Unit = Format(MaxTorque * (0.86805) / 100, "0.00")
         ElseIf Unit_ComboBox.SelectedIndex = 3 Then   ' 3=Kgf-m
@@ -187,7 +187,7 @@ errorHandler:
         If Unit_ComboBox.SelectedIndex = 0 Then   ' 0 =N-m 
             MinTorque_Unit = Format(MinTorque * (0.0980392156) / 100, "0.00")
         ElseIf Unit_ComboBox.SelectedIndex = 1 Then   ' 1=kgf.cm 
-            MinTorque_Unit = Format((MinTorque * 1) / 100, "0.00")
+            MinTorque_Unit = Format(MinTorque / 100, "0.00")
         ElseIf Unit_ComboBox.SelectedIndex = 2 Then  '  2 =lbf-in 
             MinTorque_Unit = Format(MinTorque * (0.86805) / 100, "0.00")
         ElseIf Unit_ComboBox.SelectedIndex = 3 Then   ' 3=Kgf-m
@@ -535,12 +535,6 @@ errorHandler:
     Public Sub Cal_Start(ByVal Mode As Integer, ByVal ComScale As Integer, ByVal SCS As Integer)
         Dim byteBuffer As Byte()
         Dim value As Double
-        Dim myDate As Date = Date.Now
-        Dim abyte() As Byte = System.BitConverter.GetBytes(CUShort(Mid(Now.Year.ToString, 1, 2)))
-        Dim bbyte() As Byte = System.BitConverter.GetBytes(CUShort(Mid(Now.Year.ToString, 3, 2)))
-        Dim [cbyte]() As Byte = System.BitConverter.GetBytes(CUShort(Now.Year.ToString))
-        Dim dbyte() As Byte = System.BitConverter.GetBytes(CUShort(Now.Month.ToString))
-        Dim ebyte() As Byte = System.BitConverter.GetBytes(CUShort(Date.Today.Day.ToString))
 
         byteBuffer = New Byte(11) {}  'Create the packet
         byteBuffer(0) = &H5D          'Header
@@ -573,11 +567,6 @@ errorHandler:
     ''' </summary>
     Public Sub SendMode81Response(ByVal CalibrateStatus As Integer)
         Try
-            Dim value As Double
-            Dim myDate As Date = Date.Now
-            Dim [cbyte]() As Byte = System.BitConverter.GetBytes(CUShort(Now.Year.ToString))
-            Dim dbyte() As Byte = System.BitConverter.GetBytes(CUShort(Now.Month.ToString))
-            Dim ebyte() As Byte = System.BitConverter.GetBytes(CUShort(Date.Today.Day.ToString))
             Dim byteBuffer As Byte() = New Byte(6) {}  'Create the packet
             byteBuffer(0) = &H5D          'Header
             byteBuffer(1) = &H4E          'PC -> Slave
@@ -655,12 +644,11 @@ errorHandler:
                     Text_Byte(A) = 48
                 End If
             Next
-            Dim Torque_Count As Double
             Dim CTDSTorque As String = ComScale.Text
             ' Under Option Strict Off, comparing SampleSize.Text with an Integer is numeric. When
             ' this scale's sample count is reached and another scale remains, the next scale is
             ' selected and sent.
-            If SampleSize.Text = Count_Begin And Val(ComScale.SelectedIndex) < Val(ComScale.Items.Count - 1) Then
+            If SampleSize.Text = Count_Begin And ComScale.SelectedIndex < ComScale.Items.Count - 1 Then
                 ComScale.SelectedIndex += 1
                 CTDSTorque = ComScale.Text
             ElseIf SampleSize.SelectedIndex = 0 And Count_Begin_Real = 5 Or SampleSize.SelectedIndex = 1 And Count_Begin_Real = 10 Then

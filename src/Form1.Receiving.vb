@@ -1,9 +1,6 @@
 Imports TAS_NE.Common_Function
-Imports TAS_NE.Sub_Function
-Imports TAS_NE.Class_Function
 Imports System.IO.Ports
 Imports System.Threading
-Imports TAS_Cal_System.Common_Function
 Imports DevComponents.DotNetBar
 Imports System.Data.OleDb
 
@@ -417,10 +414,10 @@ Partial Public Class Form1
                         ' equal byte 13. Bytes summing to 300, for example, need a byte 13 of 44.
                         ' On a mismatch the sub exits before any value is taken and before the hex
                         ' dump at the end, and Cal_Msg_Err_Timer keeps running.
-                        Dim check_sum As Double = (CDec(data(5)) + CDec(data(6)) + CDec(data(7)) + CDec(data(8)) + CDec(data(9)) + CDec(data(10)) + CDec(data(11)) + CDec(data(12))) Mod 256
+                        Dim check_sum As Double = (CDec(data(5)) + data(6) + data(7) + data(8) + data(9) + data(10) + data(11) + data(12)) Mod 256
 
 
-                        If check_sum <> CDec(data(13)) Then
+                        If check_sum <> data(13) Then
 
                             Label12.ForeColor = Drawing.Color.Red
                             Label12.Text = "check error!!"
@@ -531,7 +528,7 @@ Partial Public Class Form1
                         ShortR.Enabled = True
                         ' ReadExisting takes whatever arrived after the counted bytes were read.
                         ' Those bytes are consumed here and are never parsed as a frame.
-                        serialPort1txt.Text = SerialPort1.ReadExisting.ToString
+                        serialPort1txt.Text = SerialPort1.ReadExisting
                         CheckBox4.Checked = True
                         scalebox.Text = ComScale.Text
                         CYC_Multiple_Timer.Enabled = False
@@ -641,7 +638,7 @@ Partial Public Class Form1
                 ' whole line.
                 System.Threading.Thread.Sleep(100)
 
-                strIncoming2 = serialPort2.ReadExisting.ToString
+                strIncoming2 = serialPort2.ReadExisting
                 If strIncoming2.Contains("cm") Or strIncoming2.Contains("Cm") Then
 
                     If MeterType.Text = "KTM-1000" Then

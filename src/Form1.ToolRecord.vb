@@ -24,10 +24,9 @@ Partial Public Class Form1
     ''' </summary>
     Sub SendRecordPacket(ByVal RW, Optional ByVal reset = 0)
         Dim ID As Byte() = System.Text.Encoding.ASCII.GetBytes(BNKID1.Text.PadRight(20))
-        Dim currentTime = Date.Now
-        Dim now_year As Byte() = BitConverter.GetBytes(CType(Now.Year.ToString, UInt16))
-        Dim now_month As Byte() = BitConverter.GetBytes(CType(Now.Month.ToString, UInt16))
-        Dim now_day As Byte() = BitConverter.GetBytes(CType(Date.Today.Day.ToString, UInt16))  '維護日
+        Dim now_year As Byte() = BitConverter.GetBytes(CType(Now.Year, UInt16))
+        Dim now_month As Byte() = BitConverter.GetBytes(CType(Now.Month, UInt16))
+        Dim now_day As Byte() = BitConverter.GetBytes(CType(Date.Today.Day, UInt16))  '維護日
         Dim datas As Byte() = New Byte(48) {}
         Dim send_sum As Double
 
@@ -124,10 +123,6 @@ Partial Public Class Form1
 
     Sub SendCalibrationStatus(ByVal CalibrateStatus As Integer)
         Try
-            Dim currentTime = Date.Now
-            Dim now_year As Byte() = BitConverter.GetBytes(CType(Now.Year.ToString, UInt16))
-            Dim now_month As Byte() = BitConverter.GetBytes(CType(Now.Month.ToString, UInt16))
-            Dim now_day As Byte() = BitConverter.GetBytes(CType(Date.Today.Day.ToString, UInt16))  '維護日
             Dim datas As Byte() = New Byte(6) {}
 
             datas(0) = &H5D
@@ -155,17 +150,13 @@ Partial Public Class Form1
             ' the UInt16 conversion and is reported through ErrorTxt.
             FM_Slope = Format(NumericUpDown4.Value, "0000")
             Dim FM_Slope_byte As Byte() = BitConverter.GetBytes(CType(FM_Slope, UInt16))
-            Dim slope_typehex As Integer = CInt(Mid(FM_Slope.ToString, 1, 2))
-            Dim slope_spechex As Integer = CInt(Mid(FM_Slope.ToString, 3, 2))
             Dim text1 As String = TextBox11.Text
 
             ' An empty box is sent as zero; text that is not an integer throws into the Catch
             ' below.
             If text1 = "" Then text1 = "0"
-            Dim S_min As String = Format((Convert.ToInt32(text1)), "0000")
+            Dim S_min As String = Format(Convert.ToInt32(text1), "0000")
             Dim S_min_byte As Byte() = BitConverter.GetBytes(CType(S_min, UInt16))
-            Dim S_min_typehex As Integer = CInt(Mid(S_min.ToString, 1, 2))
-            Dim S_min_spechex As Integer = CInt(Mid(S_min.ToString, 3, 2))
             Dim datas As Byte() = New Byte(10) {}
             datas(0) = &H5D
             datas(1) = &H4E
@@ -188,10 +179,6 @@ Partial Public Class Form1
 
     Sub Cal_End(ByVal Mode As Integer)
         Try
-            Dim currentTime = Date.Now
-            Dim now_year As Byte() = BitConverter.GetBytes(CType(Now.Year.ToString, UInt16))
-            Dim now_month As Byte() = BitConverter.GetBytes(CType(Now.Month.ToString, UInt16))
-            Dim now_day As Byte() = BitConverter.GetBytes(CType(Date.Today.Day.ToString, UInt16))  '維護日
             Dim datas As Byte() = New Byte(11) {}
             datas(0) = &H5D
             datas(1) = &H4E
@@ -222,10 +209,6 @@ Partial Public Class Form1
 
     Sub Cal_Leave(ByVal Mode As Integer)
         Try
-            Dim currentTime = Date.Now
-            Dim now_year As Byte() = BitConverter.GetBytes(CType(Now.Year.ToString, UInt16))
-            Dim now_month As Byte() = BitConverter.GetBytes(CType(Now.Month.ToString, UInt16))
-            Dim now_day As Byte() = BitConverter.GetBytes(CType(Date.Today.Day.ToString, UInt16))  '維護日
             Dim datas As Byte() = New Byte(11) {}
 
             datas(0) = &H5D
@@ -379,7 +362,7 @@ Partial Public Class Form1
         Dim filepath As String
         ' "." resolves against the current working directory, which is not always the executable's
         ' folder.
-        filepath = "." & "\Model.CFG"  '抓取目前執行程式目錄로 부터 Model.cfg 파일 명을 filepath변수에 입력함
+        filepath = ".\Model.CFG"  '目前工作目錄下的 Model.cfg
 
         ComboBox1.Items.Clear() '清除ComboBox1.Items內容
         If File.Exists(filepath) Then
@@ -420,9 +403,8 @@ Partial Public Class Form1
     End Sub
     Sub DataFill()
         Try
-            Dim DataRow As String() = New String(5) {}
             DataGridView_ReceivedData.Rows(0).Cells(1).Value = "Sample Expanded Cailbration Report"
-            DataGridView_ReceivedData.Rows(1).Cells(1).Value = "Calibration on :" : DataGridView_ReceivedData.Rows(1).Cells(2).Value = Format((Now), "yyyy/MM/dd-HH:mm:ss").ToString
+            DataGridView_ReceivedData.Rows(1).Cells(1).Value = "Calibration on :" : DataGridView_ReceivedData.Rows(1).Cells(2).Value = Format(Now, "yyyy/MM/dd-HH:mm:ss")
             DataGridView_ReceivedData.Rows(2).Cells(1).Value = "S/N:" : DataGridView_ReceivedData.Rows(2).Cells(2).Value = BNKID1.Text + BNKID2.Text
             DataGridView_ReceivedData.Rows(3).Cells(1).Value = "Screwdriver(Model):" : DataGridView_ReceivedData.Rows(3).Cells(2).Value = ComboBox1.Text
             DataGridView_ReceivedData.Rows(4).Cells(1).Value = "Torque Meter Model:" : DataGridView_ReceivedData.Rows(4).Cells(2).Value = MeterType.Text
@@ -462,12 +444,12 @@ Partial Public Class Form1
         ' Reopening an already open port is outside the Try, so a failure there propagates, and
         ' the button and group box are not updated on this path.
         If SerialPort1.IsOpen = True Then  '如果SerialPort1已開啟
-            SerialPort1.Close()  '關閉SerialPort1포트
-            SerialPort1.Open()  '開始 SerialPort1포트
+            SerialPort1.Close()  '關閉SerialPort1
+            SerialPort1.Open()  '開啟SerialPort1
         Else
             Try        '開啟SerialPort1
                 SerialPort1.Open()
-                buttonStart.BackColor = Color.Green  '背景 色=
+                buttonStart.BackColor = Color.Green  '背景色
                 KTM_G.Enabled = True
                 buttonStart.Text = "Close"
                 Button5.Enabled = True
@@ -489,12 +471,12 @@ Partial Public Class Form1
         serialPort2.DataBits = ComboBox_CommPortDataBits2.Text
         serialPort2.StopBits = CInt(ComboBox_CommPortStopBits2.Text)
         If serialPort2.IsOpen = True Then  '如果serialPort2已開啟
-            serialPort2.Close()  '關閉serialPort2포트
-            serialPort2.Open()  '開始 serialPort2포트
+            serialPort2.Close()  '關閉serialPort2
+            serialPort2.Open()  '開啟serialPort2
         Else
             Try        '開啟serialPort2
                 serialPort2.Open()
-                Button1.BackColor = Color.Green  '背景 色=
+                Button1.BackColor = Color.Green  '背景色
                 ID_G.Enabled = True
                 Button1.Text = "Close"
             Catch ex As Exception '端口打開失敗: (1) 端口被占用 (2) 無此端口 (3) 端口被禁用
