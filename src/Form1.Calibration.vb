@@ -435,7 +435,7 @@ errorHandler:
         CYC_Slope_Timer.Enabled = True
     End Sub
 
-    Private Sub CYC_Slpoe_Timer_Tick(sender As Object, e As EventArgs) Handles CYC_Slope_Timer.Tick
+    Private Sub CYC_Slope_Timer_Tick(sender As Object, e As EventArgs) Handles CYC_Slope_Timer.Tick
         ' The calibration torque goes out as the scale; the controller's 82 frames carry it in byte 5.
         Cal_Start_Cyc(CYC_Slope_Timer, 1, NumericUpDown2.Value)
     End Sub
